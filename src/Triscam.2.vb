@@ -14,10 +14,10 @@ Partial Public Class Triscam
 
     Dim encoder As New DmtxImageEncoder
     Dim barcode As New ZintNet.ZintNetLib
-    Dim serialarmi As Boolean = True
+    Public serialarmi As Boolean = True
     ' Serial Port Command 
-    Dim seritekrari As Integer = 0
-    Dim serinovarmi As Boolean = False
+    Public seritekrari As Integer = 0
+    Public serinovarmi As Boolean = False
     Dim _Connections As New List(Of TcpBaglanti.ConnectionInfo)
 
     ' Variables
@@ -36,11 +36,6 @@ Partial Public Class Triscam
 
     Private Sub Triscam_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' The three profiles differ only in their values. Index positions must stay aligned
-        ' because the chosen array is used whole as machine.
-        Dim machine1 As Double() = {100, 0.9515, 105.0896, 32, 0.00628, 5.1428}
-        Dim machine2 As Double() = {65, 0.989, 65.72, 32, 0.00628, 10}
-        Dim machine3 As Double() = {65, 0.989, 65.72, 32, 0.00628, 5.1428}
         ' A failure while restoring the saved screen is swallowed, so the form still opens
         ' with the designer defaults and possibly no model box checked.
         Try
@@ -50,15 +45,7 @@ Partial Public Class Triscam
 
         End Try
         ' This runs after Ekranı_Yukle so that the restored check boxes decide the profile.
-        ' CheckBox4 wins over CheckBox3, and any other state, including none checked, gets
-        ' machine3.
-        If CheckBox4.Checked = True Then
-            machine = machine1
-        ElseIf CheckBox3.Checked = True Then
-            machine = machine2
-        Else
-            machine = machine3
-        End If
+        MakineSec()
         ' With no model chosen, the settings panel is forced to the front before the operator
         ' can work.
         If CheckBox1.CheckState = CheckState.Unchecked And CheckBox2.CheckState = CheckState.Unchecked And CheckBox3.CheckState = CheckState.Unchecked And CheckBox4.CheckState = CheckState.Unchecked And CheckBox5.CheckState = CheckState.Unchecked Then
@@ -97,6 +84,25 @@ Partial Public Class Triscam
         End If
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Sets machine to the profile of the checked model. CheckBox4 wins over CheckBox3, and any
+    ''' other state, including none checked, gets machine3.
+    ''' </summary>
+    Public Sub MakineSec()
+        ' The three profiles differ only in their values. Index positions must stay aligned
+        ' because the chosen array is used whole as machine.
+        Dim machine1 As Double() = {100, 0.9515, 105.0896, 32, 0.00628, 5.1428}
+        Dim machine2 As Double() = {65, 0.989, 65.72, 32, 0.00628, 10}
+        Dim machine3 As Double() = {65, 0.989, 65.72, 32, 0.00628, 5.1428}
+        If CheckBox4.Checked = True Then
+            machine = machine1
+        ElseIf CheckBox3.Checked = True Then
+            machine = machine2
+        Else
+            machine = machine3
+        End If
     End Sub
 
     Private Sub Triscam_Closed(sender As Object, e As EventArgs) Handles Me.Closed
@@ -465,9 +471,6 @@ Partial Public Class Triscam
         btnA.Font = New Font("Sogoe Ui", Convert.ToSingle(btnA.Size.Height / 2), FontStyle.Regular)
         txtsearch.Font = New Font("Sogoe Ui", Convert.ToSingle(btnA.Size.Height / 2), FontStyle.Regular)
     End Sub
-    Private Sub Triscam_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
-
-    End Sub
 
 
     Private Sub BtnpnlAayarlarTamam_Click(sender As Object, e As EventArgs) Handles btnpnlAayarlarTamam.Click
@@ -688,6 +691,179 @@ Partial Public Class Triscam
             Form.ActiveForm.Text = "TRISCAM  (" + opnDosya.FileName + ")"
             Dosya_Adi = opnDosya.FileName
 
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Builds the whole G-code into gcode from every item of textlist in list order, skipping the
+    ''' items hidden with "GİZLİ", and draws it.
+    ''' </summary>
+    Public Sub PbxGcodeYarat_Click(sender As Object, e As EventArgs) Handles pboxGcodeYarat.Click
+        gcode = ""
+        For i = 0 To textlist.Count - 1
+            If lboxText.Items(i) = "GİZLİ" Then
+                Continue For
+            End If
+            gcode = gcode & TextKodu(textlist(i)) & vbNewLine
+        Next
+        ciz(gcode, PictureBox1, 1, "black")
+    End Sub
+
+    ''' <summary>
+    ''' The G-code of one item: a logo through LOGO, a text through check_Format and then by
+    ''' yontem, or, in divider mode, a DUZ YAZI text through DUZ_YAZI_DIVIZOR.
+    ''' </summary>
+    Private Function TextKodu(yazi As cText) As String
+        If yazi.ytext = "LoGo" Then
+            Return LOGO(yazi)
+        End If
+        Dim metin As String = check_Format(yazi)
+        If PictureBox7.BackgroundImage IsNot Nothing And yazi.yontem = 0 Then
+            Return DUZ_YAZI_DIVIZOR(yazi, metin, txtDivizorHizi.Text)
+        End If
+        Select Case yazi.yontem
+            Case 1
+                Return YAY_DISINA_YAZI(yazi, metin)
+            Case 2
+                Return YAY_ICINE_YAZI(yazi, metin)
+            Case 3
+                Return DATAMATRIX1(yazi, barcode, metin)
+            Case Else
+                Return DUZ_YAZI(yazi, metin)
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Shows where the selected item lies by drawing its G-code alone in blue. Nothing is sent.
+    ''' </summary>
+    Public Sub Yer_Belirt()
+        If lboxText.SelectedIndex <> -1 Then
+            ciz(TextKodu(textlist(lboxText.SelectedIndex)) & vbNewLine, PictureBox1, 1, "blue")
+        End If
+    End Sub
+
+    Private Sub lboxText_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lboxText.SelectedIndexChanged
+        Yer_Belirt()
+    End Sub
+
+    Private Sub PboxLogoEkle_Click(sender As Object, e As EventArgs) Handles pboxLogoEkle.Click
+        If (pnlLogo.Visible = False) Then
+            Dim yenilogo As New cText
+            yenilogo.ytext = "LoGo"
+            textlist.Add(yenilogo)
+            lboxText.Items.Add("L" & textsayisi)
+            lboxText.SelectedIndex = -1
+            textsayisi += 1
+            lblLogoYolu.Text = yenilogo.logoyolu
+            txtLX0.Text = yenilogo.X0
+            txtLY0.Text = yenilogo.Y0
+            txtLOlcek.Text = yenilogo.textgenişliği
+            txtLYazmaHizi.Text = yenilogo.yazmahizi
+            txtLAci.Text = yenilogo.textacisi
+            txtLKodSonu.Text = yenilogo.kodsonu
+            pboxLogoEkle.Enabled = False
+            pboxTextEkle.Enabled = False
+
+            pnlLogo.BringToFront()
+            pnlLogo.Width = Me.Width * 0.15
+            pnlLogo.Visible = True
+        End If
+    End Sub
+
+    Private Sub btnLogoYolu_Click(sender As Object, e As EventArgs) Handles btnLogoYolu.Click
+        Dim opnDosya As New OpenFileDialog
+        opnDosya.Filter = "dxf dosyalari|*.dxf"
+        If opnDosya.ShowDialog() = DialogResult.OK Then
+            lblLogoYolu.Text = opnDosya.FileName
+        End If
+    End Sub
+
+    Private Sub btnLOk_Click(sender As Object, e As EventArgs) Handles btnLOk.Click
+        Dim hata As Byte = 0
+        If lboxText.SelectedIndex = -1 Then
+            lboxText.SelectedIndex = lboxText.Items.Count - 1
+        End If
+        Try
+            textlist(lboxText.SelectedIndex).logoyolu = lblLogoYolu.Text
+            textlist(lboxText.SelectedIndex).X0 = CDec(txtLX0.Text)
+            textlist(lboxText.SelectedIndex).Y0 = CDec(txtLY0.Text)
+            textlist(lboxText.SelectedIndex).textgenişliği = CDec(txtLOlcek.Text)
+            textlist(lboxText.SelectedIndex).yazmahizi = CDec(txtLYazmaHizi.Text)
+            textlist(lboxText.SelectedIndex).textacisi = CDec(txtLAci.Text)
+            textlist(lboxText.SelectedIndex).kodsonu = txtLKodSonu.Text
+        Catch ex As Exception
+            hata = 1
+        End Try
+        If hata = 1 Then
+            MsgBox("Hatalı Değer Girdiniz", MsgBoxStyle.OkOnly, "HATA MESAJI")
+            Return
+        End If
+
+        pnlAnaEkran.BringToFront()
+        pnlLogo.Visible = False
+        pboxLogoEkle.Enabled = True
+        pboxTextEkle.Enabled = True
+        PbxGcodeYarat_Click(pboxGcodeYarat, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Turns divider mode on and off. ciz and PbxGcodeYarat_Click read it as a background image.
+    ''' </summary>
+    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles PictureBox7.Click
+        If PictureBox7.BackgroundImage Is Nothing Then
+            Dim isaret As New Bitmap(PictureBox7.Width, PictureBox7.Height)
+            Graphics.FromImage(isaret).Clear(Color.LightGreen)
+            PictureBox7.BackgroundImage = isaret
+        Else
+            PictureBox7.BackgroundImage = Nothing
+        End If
+        PbxGcodeYarat_Click(pboxGcodeYarat, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Places the selected item at the clicked point: the inverse of ciz's scale at zoom 1.
+    ''' </summary>
+    Private Sub PictureBox1_MouseUp(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseUp
+        If lboxText.SelectedIndex <> -1 Then
+            textlist(lboxText.SelectedIndex).X0 = Math.Round(e.X * 100 / PictureBox1.Height, 2)
+            textlist(lboxText.SelectedIndex).Y0 = Math.Round(-e.Y * 100 / PictureBox1.Height, 2)
+            PbxGcodeYarat_Click(pboxGcodeYarat, Nothing)
+        End If
+    End Sub
+
+    Private Sub txtX0_KeyDown(sender As Object, e As KeyEventArgs) Handles txtX0.KeyDown
+        If e.KeyCode = Keys.Return Then
+            txtX0.Text = lblX.Text
+            txtY0.Text = lblY.Text
+        End If
+    End Sub
+
+    Private Sub txtLX0_KeyDown(sender As Object, e As KeyEventArgs) Handles txtLX0.KeyDown
+        If e.KeyCode = Keys.Return Then
+            txtLX0.Text = lblX.Text
+            txtLY0.Text = lblY.Text
+        End If
+    End Sub
+
+    Private Sub pboxAyarlar_Click(sender As Object, e As EventArgs) Handles pboxAyarlar.Click
+        pnlAyarlar.BringToFront()
+        pnlAyarlar.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' AYARLA: applies the checked model, saves the screen and draws the model's frame.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Ekranı_Kaydet()
+        MakineSec()
+        PbxGcodeYarat_Click(pboxGcodeYarat, Nothing)
+    End Sub
+
+    Private Sub pboxExcel_Click(sender As Object, e As EventArgs) Handles pboxExcel.Click
+        Dim opnDosya As New OpenFileDialog
+        opnDosya.Filter = "Excel dosyalari|*.xls;*.xlsx"
+        If opnDosya.ShowDialog() = DialogResult.OK Then
+            DataGridView1.DataSource = ImportExceltoDatatable(opnDosya.FileName)
         End If
     End Sub
 End Class

@@ -106,6 +106,36 @@ Partial Public Class Triscam
     Private Sub Button2_Click(sender As Object, e As EventArgs)
 
     End Sub
+    Private Sub PictureBox21_Click(sender As Object, e As EventArgs) Handles PictureBox21.Click
+        Open_File("C:\PROJELER\1PROJE.txt")
+        ActiveForm.Text = "TRISCAM  (C:\PROJELER\1PROJE.txt)"
+        Dosya_Adi = "C:\PROJELER\1PROJE.txt"
+    End Sub
+
+    Private Sub PictureBox22_Click(sender As Object, e As EventArgs) Handles PictureBox22.Click
+        Open_File("C:\PROJELER\2PROJE.txt")
+        ActiveForm.Text = "TRISCAM  (C:\PROJELER\2PROJE.txt)"
+        Dosya_Adi = "C:\PROJELER\2PROJE.txt"
+    End Sub
+
+    Private Sub PictureBox23_Click(sender As Object, e As EventArgs) Handles PictureBox23.Click
+        Open_File("C:\PROJELER\3PROJE.txt")
+        ActiveForm.Text = "TRISCAM  (C:\PROJELER\3PROJE.txt)"
+        Dosya_Adi = "C:\PROJELER\3PROJE.txt"
+    End Sub
+
+    Private Sub PictureBox24_Click(sender As Object, e As EventArgs) Handles PictureBox24.Click
+        Open_File("C:\PROJELER\4PROJE.txt")
+        ActiveForm.Text = "TRISCAM  (C:\PROJELER\4PROJE.txt)"
+        Dosya_Adi = "C:\PROJELER\4PROJE.txt"
+    End Sub
+
+    Private Sub PictureBox25_Click(sender As Object, e As EventArgs) Handles PictureBox25.Click
+        Open_File("C:\PROJELER\5PROJE.txt")
+        ActiveForm.Text = "TRISCAM  (C:\PROJELER\5PROJE.txt)"
+        Dosya_Adi = "C:\PROJELER\5PROJE.txt"
+    End Sub
+
     Private Sub PictureBox28_Click(sender As Object, e As EventArgs) Handles PictureBox28.Click
         ' The file is opened first; the title and Dosya_Adi are set only if Open_File returns
         ' without throwing.

@@ -5,11 +5,7 @@ Imports ZintNet
 Partial Public Class Triscam
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This is declared without New, so it is Nothing until assigned and must be created before the
-    ''' first Add or For Each.
-    ''' </summary>
-    Public textlist As List(Of cText)
+    Public textlist As New List(Of cText)
     Private newtext As cText
 
     ''' <summary>
