@@ -4,7 +4,7 @@ set -euo pipefail
 top=$(cd "$(dirname "$0")" && pwd)
 
 eksik=""
-for p in mono-complete xvfb libgdiplus socat gcc; do
+for p in mono-complete xvfb libgdiplus socat gcc matchbox-window-manager; do
   dpkg -s "$p" >/dev/null 2>&1 || eksik="$eksik $p"
 done
 if [ -n "$eksik" ]; then
@@ -16,9 +16,13 @@ dotnet build "$top/tests/Tests.vbproj"
 
 # The Windows paths the code names land in /PROJELER (see start.sh).
 calisma="$top/calisma/test"
+rm -rf "$calisma/ev"
 mkdir -p "$calisma/ev" /PROJELER
 ln -sfn / "$calisma/C:"
 ln -sfn / "$calisma/c:"
+# The runner works in the test assembly's folder.
+ln -sfn / "$top/tests/bin/Debug/net48/C:"
+ln -sfn / "$top/tests/bin/Debug/net48/c:"
 [ -e /Projeler ] || ln -s /PROJELER /Projeler
 
 # The stand-ins the tests talk to: the serial device and the Modbus device.
@@ -26,13 +30,20 @@ port=$(bash "$top/stubs/seri_cihaz.sh" "$calisma/cihaz" | tail -n 1)
 bash "$top/stubs/modbus_cihaz.sh" "$calisma/cihaz" 15021 >/dev/null
 trap 'kill $(cat "$calisma/cihaz/pids") 2>/dev/null || true' EXIT
 
-runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+# The runner, beside a config that keeps an exception on the finalizer thread (Mono's OleDb
+# throws there, see src/App.config) from ending the run.
+rm -rf "$calisma/runner"
+cp -r "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48" "$calisma/runner"
+sed -i 's|<runtime>|<runtime><legacyUnhandledExceptionPolicy enabled="1" />|' "$calisma/runner/xunit.console.exe.config"
+runner="$calisma/runner/xunit.console.exe"
 export LANG=tr_TR.UTF-8 MONO_IOMAP=all HOME="$calisma/ev" LD_PRELOAD="$calisma/cihaz/pty_ioctl.so"
 export TRISCAM_SERI_PORT="$port" TRISCAM_SERI_LOG="$calisma/cihaz/seri.log"
 export TRISCAM_MODBUS_PORT=15021 TRISCAM_MODBUS_LOG="$calisma/cihaz/modbus.log"
 cd "$calisma"
 set +e
-xvfb-run -a mono "$runner" "$top/tests/bin/Debug/net48/Tests.dll" -parallel none -noshadow > sonuc.txt 2>&1
+# A window manager gives the forms the activation that Form.ActiveForm reads.
+xvfb-run -a bash -c 'matchbox-window-manager -use_titlebar no & exec mono "$0" "$1" -parallel none -noshadow' \
+  "$runner" "$top/tests/bin/Debug/net48/Tests.dll" > sonuc.txt 2>&1
 rc=$?
 set -e
 cat sonuc.txt

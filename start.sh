@@ -11,6 +11,9 @@ calisma="$top/calisma"
 mkdir -p "$calisma" /PROJELER
 ln -sfn / "$calisma/C:"
 ln -sfn / "$calisma/c:"
+# A file dialog moves the working folder to where the file was saved or opened.
+ln -sfn / /PROJELER/C:
+ln -sfn / /PROJELER/c:
 [ -e /Projeler ] || ln -s /PROJELER /Projeler
 
 port=$(bash "$top/stubs/seri_cihaz.sh" "$calisma/cihaz" | tail -n 1)

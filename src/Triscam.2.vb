@@ -207,8 +207,8 @@ Partial Public Class Triscam
 
         'Accept the connection
         Dim c As TcpBaglanti.ConnectionInfo = CType(ar.AsyncState, TcpBaglanti.ConnectionInfo)
-        mi.Connections.Add(c)
         c.AcceptClient(ar)
+        mi.Connections.Add(c)
 
         'Once accepted, we need to accept another client.  This starts that listening process.
         'That means the listener will almost always be available for listening.
@@ -235,7 +235,7 @@ Partial Public Class Triscam
 
             ' Broken connections are collected here and removed after the loop. Removing from
             ' mi.Connections inside For Each would throw.
-            For Each c As TcpBaglanti.ConnectionInfo In mi.Connections
+            For Each c As TcpBaglanti.ConnectionInfo In mi.Connections.ToList()
                 If (c.Client.Connected) Then
 
                     'There are messages available from the client.
@@ -555,7 +555,7 @@ Partial Public Class Triscam
                 ciz("G01", PictureBox1, 1, "black")
 
                 Dosya_Adi = ""
-                Form.ActiveForm.Text = "TRISCAM"
+                Me.Text = "TRISCAM"
                 serinovarmi = False
             End If
         End If
@@ -572,7 +572,7 @@ Partial Public Class Triscam
         ' If the dialog is cancelled, FileName is empty. Open_File still clears the current
         ' list before it checks the name.
         Open_File(opnDosya.FileName)
-        Form.ActiveForm.Text = "TRISCAM  (" + opnDosya.FileName + ")"
+        Me.Text = "TRISCAM  (" + opnDosya.FileName + ")"
         Dim filename As String = IO.Path.GetFileName(opnDosya.FileName)
         Dosya_Adi = opnDosya.FileName
         serinovarmi = False
@@ -688,7 +688,7 @@ Partial Public Class Triscam
             Dim Yaz As New System.IO.StreamWriter(dosya_ismi)
             Yaz.Write(json)
             Yaz.Close()
-            Form.ActiveForm.Text = "TRISCAM  (" + opnDosya.FileName + ")"
+            Me.Text = "TRISCAM  (" + opnDosya.FileName + ")"
             Dosya_Adi = opnDosya.FileName
 
         End If

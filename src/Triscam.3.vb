@@ -108,31 +108,31 @@ Partial Public Class Triscam
     End Sub
     Private Sub PictureBox21_Click(sender As Object, e As EventArgs) Handles PictureBox21.Click
         Open_File("C:\PROJELER\1PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\1PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\1PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\1PROJE.txt"
     End Sub
 
     Private Sub PictureBox22_Click(sender As Object, e As EventArgs) Handles PictureBox22.Click
         Open_File("C:\PROJELER\2PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\2PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\2PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\2PROJE.txt"
     End Sub
 
     Private Sub PictureBox23_Click(sender As Object, e As EventArgs) Handles PictureBox23.Click
         Open_File("C:\PROJELER\3PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\3PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\3PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\3PROJE.txt"
     End Sub
 
     Private Sub PictureBox24_Click(sender As Object, e As EventArgs) Handles PictureBox24.Click
         Open_File("C:\PROJELER\4PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\4PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\4PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\4PROJE.txt"
     End Sub
 
     Private Sub PictureBox25_Click(sender As Object, e As EventArgs) Handles PictureBox25.Click
         Open_File("C:\PROJELER\5PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\5PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\5PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\5PROJE.txt"
     End Sub
 
@@ -140,61 +140,61 @@ Partial Public Class Triscam
         ' The file is opened first; the title and Dosya_Adi are set only if Open_File returns
         ' without throwing.
         Open_File("C:\PROJELER\6PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\6PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\6PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\6PROJE.txt"
     End Sub
 
     Private Sub PictureBox29_Click(sender As Object, e As EventArgs) Handles PictureBox29.Click
         Open_File("C:\PROJELER\7PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\7PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\7PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\7PROJE.txt"
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         Open_File("C:\PROJELER\8PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\8PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\8PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\8PROJE.txt"
     End Sub
 
     Private Sub PictureBox26_Click(sender As Object, e As EventArgs) Handles PictureBox26.Click
         Open_File("C:\PROJELER\9PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\9PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\9PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\9PROJE.txt"
     End Sub
 
     Private Sub PictureBox27_Click(sender As Object, e As EventArgs) Handles PictureBox27.Click
         Open_File("C:\PROJELER\10PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\10PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\10PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\10PROJE.txt"
     End Sub
 
     Private Sub PictureBox33_Click(sender As Object, e As EventArgs) Handles PictureBox33.Click
         Open_File("C:\PROJELER\11PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\11PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\11PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\11PROJE.txt"
     End Sub
 
     Private Sub PictureBox34_Click(sender As Object, e As EventArgs) Handles PictureBox34.Click
         Open_File("C:\PROJELER\12PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\12PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\12PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\12PROJE.txt"
     End Sub
 
     Private Sub PictureBox32_Click(sender As Object, e As EventArgs) Handles PictureBox32.Click
         Open_File("C:\PROJELER\13PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\13PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\13PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\13PROJE.txt"
     End Sub
 
     Private Sub PictureBox30_Click(sender As Object, e As EventArgs) Handles PictureBox30.Click
         Open_File("C:\PROJELER\14PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\14PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\14PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\14PROJE.txt"
     End Sub
 
     Private Sub PictureBox31_Click(sender As Object, e As EventArgs) Handles PictureBox31.Click
         Open_File("C:\PROJELER\15PROJE.txt")
-        ActiveForm.Text = "TRISCAM  (C:\PROJELER\15PROJE.txt)"
+        Me.Text = "TRISCAM  (C:\PROJELER\15PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\15PROJE.txt"
     End Sub
 
