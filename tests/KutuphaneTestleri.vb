@@ -5,13 +5,7 @@ Imports ZXing
 ''' The DataMatrix item and the Modbus count, through the replacements in stubs/.
 ''' </summary>
 Public Class KutuphaneTestleri
-    Implements IDisposable
-
-    Private ReadOnly f As Triscam = Form()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormuKapat()
-    End Sub
+    Inherits FormTesti
 
     <Fact>
     Sub Karekod_onizlemede_cizilir_ve_modulleri_ayni_yaziyi_verir()

@@ -5,17 +5,11 @@ Imports Dravovio
 ''' data check, simulation and the machine buttons.
 ''' </summary>
 Public Class MakineTestleri
-    Implements IDisposable
-
-    Private ReadOnly f As Triscam = Form()
+    Inherits FormTesti
 
     Public Sub New()
         f.txtSure.Text = "10"
         f.txtSayilan.Text = "0"
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormuKapat()
     End Sub
 
     Private Function SatirSayisi() As Integer

@@ -164,3 +164,16 @@ Module Ortak
     End Function
 
 End Module
+
+''' <summary>
+''' A test class on this thread's shown form, disposed after each test.
+''' </summary>
+Public MustInherit Class FormTesti
+    Implements IDisposable
+
+    Protected ReadOnly f As Triscam = Form()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FormuKapat()
+    End Sub
+End Class

@@ -5,13 +5,7 @@ Imports Dravovio
 ''' saved screen, the grid search and the Excel import.
 ''' </summary>
 Public Class ProjeTestleri
-    Implements IDisposable
-
-    Private ReadOnly f As Triscam = Form()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormuKapat()
-    End Sub
+    Inherits FormTesti
 
     Private Sub Duzenle()
         YaziEkle(f, "KAYIT")

@@ -7,13 +7,7 @@ Imports Dravovio
 ''' The TCP listener behind START/STOP.
 ''' </summary>
 Public Class TcpTestleri
-    Implements IDisposable
-
-    Private ReadOnly f As Triscam = Form()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormuKapat()
-    End Sub
+    Inherits FormTesti
 
     Private Sub Bekle(kosul As Func(Of Boolean))
         Dim saat = Stopwatch.StartNew()

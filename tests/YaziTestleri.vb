@@ -5,13 +5,7 @@ Imports Dravovio
 ''' divider mode, through the form's own handlers.
 ''' </summary>
 Public Class YaziTestleri
-    Implements IDisposable
-
-    Private ReadOnly f As Triscam = Form()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormuKapat()
-    End Sub
+    Inherits FormTesti
 
     <Theory>
     <InlineData(0)>
