@@ -30,12 +30,7 @@ port=$(bash "$top/stubs/seri_cihaz.sh" "$calisma/cihaz" | tail -n 1)
 bash "$top/stubs/modbus_cihaz.sh" "$calisma/cihaz" 15021 >/dev/null
 trap 'kill $(cat "$calisma/cihaz/pids") 2>/dev/null || true' EXIT
 
-# The runner, beside a config that keeps an exception on the finalizer thread (Mono's OleDb
-# throws there, see src/App.config) from ending the run.
-rm -rf "$calisma/runner"
-cp -r "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48" "$calisma/runner"
-sed -i 's|<runtime>|<runtime><legacyUnhandledExceptionPolicy enabled="1" />|' "$calisma/runner/xunit.console.exe.config"
-runner="$calisma/runner/xunit.console.exe"
+runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export LANG=tr_TR.UTF-8 MONO_IOMAP=all HOME="$calisma/ev" LD_PRELOAD="$calisma/cihaz/pty_ioctl.so"
 export TRISCAM_SERI_PORT="$port" TRISCAM_SERI_LOG="$calisma/cihaz/seri.log"
 export TRISCAM_MODBUS_PORT=15021 TRISCAM_MODBUS_LOG="$calisma/cihaz/modbus.log"

@@ -206,8 +206,8 @@ Partial Public Class Triscam
             MessageBoxButtons.YesNo)
 
         If mesaj = Windows.Forms.DialogResult.Yes Then
-            ' Yes also closes every other open form of the application.
-            Application.Exit()
+            ' Yes lets the close go on: the application ends with its main form, and every other
+            ' open form with it.
         ElseIf mesaj = Windows.Forms.DialogResult.No Then
             ' A YesNo box can only return Yes or No, so cancelling here is the only way the form
             ' stays open.

@@ -52,9 +52,10 @@ Module Ortak
 
     ''' <summary>
     ''' Runs the action and answers every box it opens: a file dialog gets the file name and its
-    ''' Save or Open button, a message box is closed. Returns the messages, one a line.
+    ''' Save or Open button, a message box is closed; given an answer, the first message box gets
+    ''' the button of that name. Returns the messages, one a line.
     ''' </summary>
-    Function Mesajlar(islem As Action, Optional dosya As String = Nothing) As String
+    Function Mesajlar(islem As Action, Optional dosya As String = Nothing, Optional cevap As DialogResult = DialogResult.None) As String
         Dim metinler As New List(Of String)
         Dim zamanlayici As New Timer With {.Interval = 50}
         AddHandler zamanlayici.Tick,
@@ -64,6 +65,11 @@ Module Ortak
                     Dim alan = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     If alan IsNot Nothing Then
                         metinler.Add(CStr(alan.GetValue(f)))
+                        If cevap <> DialogResult.None Then
+                            f.Controls.OfType(Of Button).First(Function(b) b.Text = cevap.ToString()).PerformClick()
+                            cevap = DialogResult.None
+                            Continue For
+                        End If
                     ElseIf dosya IsNot Nothing Then
                         f.Controls.OfType(Of ComboBox).First(Function(k) k.DropDownStyle = ComboBoxStyle.DropDown).Text = dosya
                         f.Controls.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()

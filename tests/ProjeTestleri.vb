@@ -82,40 +82,81 @@ Public Class ProjeTestleri
     End Sub
 
     <Fact>
-    Sub Model_ve_sayaclar_kapatip_acinca_geri_gelir()
+    Sub Cikista_Hayir_acik_tutar_Evet_ekrani_kaydedip_durdurma_cercevesini_gonderir()
         f.CheckBox1.Checked = False
         f.CheckBox5.Checked = True
         f.txtSayilan.Text = "17"
         f.txtHedef.Text = "40"
-        Assert.Equal("Programdan Çıkılsın Mı?", Mesajlar(Sub() f.Close()))
+        Baglan(f)
+        Assert.Equal("Programdan Çıkılsın Mı?", Mesajlar(Sub() f.Close(), cevap:=DialogResult.No))
+        Assert.True(f.Visible)
+        Dim gelen = Gonderilen(Sub() Assert.Equal("Programdan Çıkılsın Mı?", Mesajlar(Sub() f.Close(), cevap:=DialogResult.Yes)))
+        Assert.True(f.IsDisposed)
+        Assert.Equal({0, 0, 0, 0, 0, 0, 0, 0, 0, 1, 100, 0, 0}, gelen.Last())
+        Assert.Equal("1", GetSetting("Triscam", "checkbox", "checkbox5"))
         Dim yeni = Form()
-        Assert.NotSame(f, yeni)
         Assert.True(yeni.CheckBox5.Checked)
         Assert.Equal({"17", "40"}, {yeni.txtSayilan.Text, yeni.txtHedef.Text})
     End Sub
 
-    <Fact>
-    Sub Tabloda_aranan_satir_ogelerin_yazilarini_doldurur()
-        YaziEkle(f, "BIR")
-        YaziEkle(f, "IKI")
-        f.DataGridView1.Columns.Add("kod", "kod")
-        f.DataGridView1.Columns.Add("a", "a")
-        f.DataGridView1.Columns.Add("b", "b")
-        f.DataGridView1.Rows.Add("K7", "X1", "Y2")
-        f.DataGridView1.Rows.Add("K8", "ALFA", "BETA")
-        f.txtsearch.Text = "K8"
-        Tus(f.txtsearch, Keys.Enter)
-        Assert.Equal({"ALFA", "BETA"}, f.textlist.Select(Function(t) t.ytext))
-        f.txtsearch.Text = "K9"
-        Assert.Equal("Data Bulunamadı", Mesajlar(Sub() Tus(f.txtsearch, Keys.Enter)))
+    ''' <summary>
+    ''' Writes an .xlsx of one sheet, Sayfa1, one row an array: numbers as numbers, the rest as
+    ''' text.
+    ''' </summary>
+    Private Shared Sub KitapYaz(dosya As String, ParamArray satirlar As Object()())
+        Dim xml = Function(ic As String) "<?xml version=""1.0"" encoding=""UTF-8""?>" & ic
+        Dim veri = String.Concat(satirlar.Select(Function(s) "<row>" & String.Concat(s.Select(
+            Function(v) If(TypeOf v Is String, "<c t=""inlineStr""><is><t>" & CStr(v) & "</t></is></c>", "<c><v>" & CStr(v) & "</v></c>"))) & "</row>"))
+        Dim ns = " xmlns=""http://schemas.openxmlformats.org/"
+        Dim iliski = ns & "package/2006/relationships""><Relationship Id=""rId1"" Type=""http://schemas.openxmlformats.org/officeDocument/2006/relationships/"
+        Dim parcalar As New Dictionary(Of String, String) From {
+            {"[Content_Types].xml", xml("<Types" & ns & "package/2006/content-types""><Default Extension=""rels"" ContentType=""application/vnd.openxmlformats-package.relationships+xml""/><Default Extension=""xml"" ContentType=""application/xml""/><Override PartName=""/xl/workbook.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml""/><Override PartName=""/xl/worksheets/sheet1.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml""/></Types>")},
+            {"_rels/.rels", xml("<Relationships" & iliski & "officeDocument"" Target=""xl/workbook.xml""/></Relationships>")},
+            {"xl/workbook.xml", xml("<workbook" & ns & "spreadsheetml/2006/main"" xmlns:r=""http://schemas.openxmlformats.org/officeDocument/2006/relationships""><sheets><sheet name=""Sayfa1"" sheetId=""1"" r:id=""rId1""/></sheets></workbook>")},
+            {"xl/_rels/workbook.xml.rels", xml("<Relationships" & iliski & "worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>")},
+            {"xl/worksheets/sheet1.xml", xml("<worksheet" & ns & "spreadsheetml/2006/main""><sheetData>" & veri & "</sheetData></worksheet>")}}
+        File.Delete(dosya)
+        Using zip = IO.Compression.ZipFile.Open(dosya, IO.Compression.ZipArchiveMode.Create)
+            For Each p In parcalar
+                Using yazici As New StreamWriter(zip.CreateEntry(p.Key).Open())
+                    yazici.Write(p.Value)
+                End Using
+            Next
+        End Using
     End Sub
 
     <Fact>
-    Sub Excel_aktarimi_Mono_altinda_hatayi_gosterir_ve_tabloyu_bos_birakir()
+    Sub Excel_satirlari_tabloya_gelir_arama_ve_F_onlari_kullanir()
         Dim dosya As String = Path.Combine(Path.GetTempPath(), "veri.xlsx")
+        KitapYaz(dosya, {"NO", "A", "B"}, {1001, "X1", "Y2"}, {1002, "ALFA", "BETA"})
+        Assert.Equal("", Mesajlar(Sub() Tikla(f.pboxExcel), dosya))
+        Assert.Equal({"NO", "A", "B"}, f.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
+        Assert.Equal("ALFA", f.DataGridView1.Rows(1).Cells(1).Value)
+        YaziEkle(f, "BIR")
+        YaziEkle(f, "IKI")
+        f.txtsearch.Text = "1002"
+        Tus(f.txtsearch, Keys.Enter)
+        Assert.Equal({"ALFA", "BETA"}, f.textlist.Select(Function(t) t.ytext))
+        f.txtsearch.Text = "1003"
+        Assert.Equal("Data Bulunamadı", Mesajlar(Sub() Tus(f.txtsearch, Keys.Enter)))
+
+        f.textlist.Clear()
+        f.lboxText.Items.Clear()
+        f.txtsirano.Text = "0"
+        YaziEkle(f, "+F")
+        Assert.Equal("1001", f.serinokopyala)
+        Baglan(f)
+        Tikla(f.pboxPlay)
+        Assert.Equal("1002", f.serinokopyala)
+        Assert.Equal("Sayfanın Sonuna Ulaşıldı", Mesajlar(Sub() Tikla(f.pboxPlay)))
+        Assert.Equal("0", f.txtsirano.Text)
+    End Sub
+
+    <Fact>
+    Sub Excel_kitabi_olmayan_dosya_hatayi_gosterir_ve_tabloyu_bos_birakir()
+        Dim dosya As String = Path.Combine(Path.GetTempPath(), "bos.xlsx")
         File.WriteAllText(dosya, "")
-        Dim mesaj As String = Mesajlar(Sub() Tikla(f.pboxExcel), dosya)
-        Assert.Contains("OleDb", mesaj)
+        Assert.NotEqual("", Mesajlar(Sub() Tikla(f.pboxExcel), dosya))
         Assert.Equal(0, f.DataGridView1.Columns.Count)
     End Sub
 
