@@ -82,11 +82,11 @@ Namespace ZintNet
             Dim hints As New Dictionary(Of EncodeHintType, Object)
             hints(EncodeHintType.MARGIN) = 0
 
+            Dim rows As Integer
+            Dim columns As Integer
             If DataMatrixSize = DataMatrixSize.Automatic Then
                 hints(EncodeHintType.DATA_MATRIX_SHAPE) = SymbolShapeHint.FORCE_SQUARE
             Else
-                Dim rows As Integer
-                Dim columns As Integer
                 GetRowsAndColumns(DataMatrixSize, rows, columns)
                 Dim size As New Dimension(columns, rows)
                 hints(EncodeHintType.MIN_SIZE) = size
@@ -98,13 +98,8 @@ Namespace ZintNet
             Dim result As BitMatrix = New DataMatrixWriter().encode(text, BarcodeFormat.DATA_MATRIX, 0, 0, hints)
 
             ' A size ZXing cannot make must not come back as some other size.
-            If DataMatrixSize <> DataMatrixSize.Automatic Then
-                Dim rows As Integer
-                Dim columns As Integer
-                GetRowsAndColumns(DataMatrixSize, rows, columns)
-                If result.Height <> rows OrElse result.Width <> columns Then
-                    Throw New ArgumentException("The text does not fit a " & DataMatrixSize.ToString() & " symbol.")
-                End If
+            If DataMatrixSize <> DataMatrixSize.Automatic AndAlso (result.Height <> rows OrElse result.Width <> columns) Then
+                Throw New ArgumentException("The text does not fit a " & DataMatrixSize.ToString() & " symbol.")
             End If
 
             matrix = result
