@@ -144,8 +144,9 @@ Module Gcode_Isleme
                     Triscam.textlist(Triscam.lboxText.SelectedIndex).X0 -= 0.5
                     Triscam.PbxGcodeYarat_Click(Triscam.pboxGcodeYarat, Nothing)
                 Catch
-                    Triscam.Yer_Belirt()
                 End Try
+
+                Triscam.Yer_Belirt()
             Case Keys.Shift + Keys.Up
                 Try
                     Triscam.textlist(Triscam.lboxText.SelectedIndex).Y0 += 0.5

@@ -39,7 +39,11 @@ Module Module1
 
             ekran.MakeTransparent()
 
+            grafik.Dispose()
+            kalem.Dispose()
+            Dim eski As Image = Triscam.PictureBox1.Image
             Triscam.PictureBox1.Image = ekran
+            If eski IsNot Nothing Then eski.Dispose()
 
             Triscam.PictureBox1.Refresh()
 
@@ -64,21 +68,23 @@ Module Module1
 
             ' HDR=YES reads the first sheet row as column names. The ACE 12.0 OLE DB provider must
             ' be installed.
-            Dim oleconn As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & filepath & ";Extended Properties=""Excel 12.0;HDR=YES;""")
-            oleconn.Open()
-            ' Only the first table the schema lists is imported.
-            Dim sheetName = oleconn.GetSchema("Tables").Rows(0)("TABLE_NAME")
-            If sheetName = "" Then
-                MsgBox("Aktif Sayfa Yok")
-                Return Nothing
-            End If
-            Dim sql = String.Format("SELECT * FROM [{0}]", sheetName)
-            Dim da As New OleDbDataAdapter(sql, oleconn)
+            ' The connection is closed on every way out, so the workbook is not left locked.
+            Using oleconn As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & filepath & ";Extended Properties=""Excel 12.0;HDR=YES;""")
+                oleconn.Open()
+                ' Only the first table the schema lists is imported.
+                Dim sheetName = oleconn.GetSchema("Tables").Rows(0)("TABLE_NAME")
+                If sheetName = "" Then
+                    MsgBox("Aktif Sayfa Yok")
+                    Return Nothing
+                End If
+                Dim sql = String.Format("SELECT * FROM [{0}]", sheetName)
+                Dim da As New OleDbDataAdapter(sql, oleconn)
 
-            da.Fill(ds)
+                da.Fill(ds)
 
-            dt = ds.Tables(0)
-            Return dt
+                dt = ds.Tables(0)
+                Return dt
+            End Using
 
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Critical)
@@ -157,20 +163,19 @@ Module Module1
 
     Public Sub Ekranı_Yukle()
 
-        ' A missing key returns "", which does not convert to CheckState and throws, so
-        ' Ekranı_Kaydet must have run once first.
-        Triscam.CheckBox1.CheckState = GetSetting("Triscam", "checkbox", "checkbox1", "")
-        Triscam.CheckBox2.CheckState = GetSetting("Triscam", "checkbox", "checkbox2", "")
-        Triscam.CheckBox3.CheckState = GetSetting("Triscam", "checkbox", "checkbox3", "")
-        Triscam.CheckBox4.CheckState = GetSetting("Triscam", "checkbox", "checkbox4", "")
-        Triscam.CheckBox5.CheckState = GetSetting("Triscam", "checkbox", "checkbox5", "")
-        Triscam.CheckBox6.CheckState = GetSetting("Triscam", "checkbox", "checkbox6", "")
+        ' A key that was never saved keeps the control's current state or text.
+        Triscam.CheckBox1.CheckState = GetSetting("Triscam", "checkbox", "checkbox1", Triscam.CheckBox1.CheckState)
+        Triscam.CheckBox2.CheckState = GetSetting("Triscam", "checkbox", "checkbox2", Triscam.CheckBox2.CheckState)
+        Triscam.CheckBox3.CheckState = GetSetting("Triscam", "checkbox", "checkbox3", Triscam.CheckBox3.CheckState)
+        Triscam.CheckBox4.CheckState = GetSetting("Triscam", "checkbox", "checkbox4", Triscam.CheckBox4.CheckState)
+        Triscam.CheckBox5.CheckState = GetSetting("Triscam", "checkbox", "checkbox5", Triscam.CheckBox5.CheckState)
+        Triscam.CheckBox6.CheckState = GetSetting("Triscam", "checkbox", "checkbox6", Triscam.CheckBox6.CheckState)
 
-        Triscam.txtSayilan.Text = GetSetting("Triscam", "textboxes", "txtSayilan", "")
-        Triscam.txtHedef.Text = GetSetting("Triscam", "textboxes", "txtHedef", "")
-        Triscam.txtSure.Text = GetSetting("Triscam", "textboxes", "txtSure", "")
-        Triscam.txtXAynaMerkezi.Text = GetSetting("Triscam", "textboxes", "txtXAynaMerkezi", "")
-        Triscam.txtYAynaMerkezi.Text = GetSetting("Triscam", "textboxes", "txtYAynaMerkezi", "")
+        Triscam.txtSayilan.Text = GetSetting("Triscam", "textboxes", "txtSayilan", Triscam.txtSayilan.Text)
+        Triscam.txtHedef.Text = GetSetting("Triscam", "textboxes", "txtHedef", Triscam.txtHedef.Text)
+        Triscam.txtSure.Text = GetSetting("Triscam", "textboxes", "txtSure", Triscam.txtSure.Text)
+        Triscam.txtXAynaMerkezi.Text = GetSetting("Triscam", "textboxes", "txtXAynaMerkezi", Triscam.txtXAynaMerkezi.Text)
+        Triscam.txtYAynaMerkezi.Text = GetSetting("Triscam", "textboxes", "txtYAynaMerkezi", Triscam.txtYAynaMerkezi.Text)
     End Sub
 #End Region
 

@@ -68,7 +68,7 @@ Module Module_Textler
                 'ilk vardiya
                 sonuc = "1"
                 Return sonuc
-            ElseIf suan > "00:00" And suan < v2 Then
+            ElseIf suan >= "00:00" And suan < v2 Then
                 'ilk vardiya
                 sonuc = "1"
                 Return sonuc
@@ -282,7 +282,7 @@ Module Module_Textler
                             Dim hip As Double = Math.Sqrt((x_1 ^ 2) + (y_1 ^ 2))
                             Dim sinpsi As Double
                             If x_1 = 0 Then
-                                sinpsi = 0.0
+                                sinpsi = Math.Sign(CDbl(y_1)) * Math.PI / 2
                             Else
                                 sinpsi = Math.Atan(y_1 / x_1)
                             End If
@@ -310,7 +310,7 @@ Module Module_Textler
                             Dim hip As Double = Math.Sqrt((x_1 ^ 2) + (y_1 ^ 2))
                             Dim sinpsi As Double
                             If x_1 = 0 Then
-                                sinpsi = 0.0 ' if X==0 set this to 0 as well
+                                sinpsi = Math.Sign(CDbl(y_1)) * Math.PI / 2
                             Else
                                 sinpsi = Math.Atan(y_1 / x_1)
                             End If
@@ -400,6 +400,11 @@ Module Module_Textler
         For i = 1 To ytext.Length
             mektup_ucfl = Asc(Mid(ytext, i, 1))
 
+            ' Line feeds are skipped and do not advance the pen.
+            If mektup_ucfl = 10 Then
+                Continue For
+            End If
+
             newtext.textacisi = Replace(newtext.textacisi, ".", ",")
             newtext.textgenişliği = Replace(newtext.textgenişliği, ".", ",")
             newtext.textboyu = Replace(newtext.textboyu, ".", ",")
@@ -431,7 +436,7 @@ Module Module_Textler
                             Dim hip As Double = Math.Sqrt((a ^ 2) + (b ^ 2))
                             Dim sinpsi As Double
                             If a = 0 Then
-                                sinpsi = 0.0
+                                sinpsi = Math.Sign(CDbl(b)) * Math.PI / 2
                             Else
                                 sinpsi = Math.Atan(b / a)
                             End If
@@ -464,7 +469,7 @@ Module Module_Textler
                             Dim hip As Double = Math.Sqrt((a ^ 2) + (b ^ 2))
                             Dim sinpsi As Double
                             If a = 0 Then
-                                sinpsi = 0.0
+                                sinpsi = Math.Sign(CDbl(b)) * Math.PI / 2
                             Else
                                 sinpsi = Math.Atan(b / a)
                             End If
@@ -549,6 +554,11 @@ Module Module_Textler
         For i = 1 To ytext.Length
             mektup_ucfl = Asc(Mid(ytext, i, 1))
 
+            ' Line feeds are skipped and do not advance the pen.
+            If mektup_ucfl = 10 Then
+                Continue For
+            End If
+
             newtext.textacisi = Replace(newtext.textacisi, ".", ",")
             newtext.textgenişliği = Replace(newtext.textgenişliği, ".", ",")
             newtext.textboyu = Replace(newtext.textboyu, ".", ",")
@@ -580,7 +590,7 @@ Module Module_Textler
                             Dim r_h As Double = Math.Sqrt((a ^ 2) + (b ^ 2))
                             Dim sinpsi As Double
                             If a = 0 Then
-                                sinpsi = 0.0
+                                sinpsi = Math.Sign(CDbl(b)) * Math.PI / 2
                             Else
                                 sinpsi = Math.Atan(b / a)
                             End If
@@ -604,7 +614,7 @@ Module Module_Textler
                             Dim r_h As Double = Math.Sqrt((a ^ 2) + (b ^ 2))
                             Dim sinpsi As Double
                             If a = 0 Then
-                                sinpsi = 0.0
+                                sinpsi = Math.Sign(CDbl(b)) * Math.PI / 2
                             Else
                                 sinpsi = Math.Atan(b / a)
                             End If
@@ -805,6 +815,7 @@ Module Module_Textler
                 Next
             End If
         Next
+        bmp.Dispose()
 
         Gcode = "F" & Triscam.txtJogHızı.Text & " G00 M5" & vbNewLine & gcData
         If newtext.kodsonu <> "" Then
@@ -862,8 +873,8 @@ Module Module_Textler
 
                 ' Angles are measured from the +Y axis, which is why Sin gives X and Cos gives Y
                 ' below.
-                Dim sinpsio As Double = Math.Atan(x0 / y0)
-                Dim sinpsiB As Double = Math.Atan(x_dxf / y_dxf)
+                Dim sinpsio As Double = If(x0 = 0, 0.0, Math.Atan(x0 / y0))
+                Dim sinpsiB As Double = If(x_dxf = 0, 0.0, Math.Atan(x_dxf / y_dxf))
                 Dim hipo As Double = Math.Sqrt((x0 ^ 2) + (y0 ^ 2))
                 Dim hipi As Double = Math.Sqrt((x_dxf ^ 2) + (y_dxf ^ 2))
                 Dim sinpsi As Double = sinpsio - (newtext.textacisi * 6.2831 / 360)
@@ -995,7 +1006,7 @@ Module Module_Textler
                             Dim hip As Double = Math.Sqrt((x_1 ^ 2) + (y_1 ^ 2))
                             Dim sinpsi As Double
                             If x_1 = 0 Then
-                                sinpsi = 0.0
+                                sinpsi = Math.Sign(CDbl(y_1)) * Math.PI / 2
                             Else
                                 sinpsi = Math.Atan(y_1 / x_1)
                             End If
@@ -1023,7 +1034,7 @@ Module Module_Textler
                             Dim hip As Double = Math.Sqrt((x_1 ^ 2) + (y_1 ^ 2))
                             Dim sinpsi As Double
                             If x_1 = 0 Then
-                                sinpsi = 0.0 ' if X==0 set this to 0 as well
+                                sinpsi = Math.Sign(CDbl(y_1)) * Math.PI / 2
                             Else
                                 sinpsi = Math.Atan(y_1 / x_1)
                             End If
@@ -1218,7 +1229,13 @@ Module Module_Textler
                 g.DrawLine(p2, CSng(pozxint), CSng(pozyint), CSng(newlinex), CSng(newliney))
 
             Next
+            Dim eski As Image = PictureBox1.BackgroundImage
             PictureBox1.BackgroundImage = canvas
+            If eski IsNot Nothing Then eski.Dispose()
+            g.Dispose()
+            For Each kalem As Pen In {p1, p2, pathPen, startPen, SabitCizgi, DeltaCizgi}
+                kalem.Dispose()
+            Next
 
             Triscam.pboxPlay.Enabled = True
             Triscam.pboxPlay.BackColor = Color.Transparent

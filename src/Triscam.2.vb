@@ -150,13 +150,14 @@ Partial Public Class Triscam
             _Listener.Start()
 
             ' DoAcceptClient and DoMonitorConnections both reach the MonitorInfo through
-            ' _ConnectionMontior.AsyncState. That field must stay assigned while the listener
-            ' runs.
-            Call ListenForClient()
+            ' _ConnectionMontior.AsyncState. That field is assigned before the task starts and
+            ' before the first client can be accepted, and stays assigned while the listener runs.
+            _ConnectionMontior = New System.Threading.Tasks.Task(AddressOf DoMonitorConnections,
+                                                                 New TcpBaglanti.MonitorInfo(_Listener, _Connections),
+                                                                 System.Threading.Tasks.TaskCreationOptions.LongRunning)
+            _ConnectionMontior.Start()
 
-            _ConnectionMontior = System.Threading.Tasks.Task.Factory.StartNew(AddressOf DoMonitorConnections,
-                                                                               New TcpBaglanti.MonitorInfo(_Listener, _Connections),
-                                                                               System.Threading.Tasks.TaskCreationOptions.LongRunning)
+            Call ListenForClient()
         Else
             StartStopButton.Text = "Start"
 
@@ -208,7 +209,10 @@ Partial Public Class Triscam
         'Accept the connection
         Dim c As TcpBaglanti.ConnectionInfo = CType(ar.AsyncState, TcpBaglanti.ConnectionInfo)
         c.AcceptClient(ar)
-        mi.Connections.Add(c)
+        ' The monitor task reads and changes the same list on its own thread.
+        SyncLock mi.Connections
+            mi.Connections.Add(c)
+        End SyncLock
 
         'Once accepted, we need to accept another client.  This starts that listening process.
         'That means the listener will almost always be available for listening.
@@ -234,8 +238,13 @@ Partial Public Class Triscam
             Dim connectionsToDelete As New List(Of TcpBaglanti.ConnectionInfo)
 
             ' Broken connections are collected here and removed after the loop. Removing from
-            ' mi.Connections inside For Each would throw.
-            For Each c As TcpBaglanti.ConnectionInfo In mi.Connections.ToList()
+            ' mi.Connections inside For Each would throw. The copy is taken under the lock that
+            ' DoAcceptClient holds while it adds a client.
+            Dim liste As List(Of TcpBaglanti.ConnectionInfo)
+            SyncLock mi.Connections
+                liste = mi.Connections.ToList()
+            End SyncLock
+            For Each c As TcpBaglanti.ConnectionInfo In liste
                 If (c.Client.Connected) Then
 
                     'There are messages available from the client.
@@ -271,10 +280,12 @@ Partial Public Class Triscam
 
                 'There is at least one connection to remove from the UI.
                 'The connection count has changed.
-                Do While connectionsToDelete.Count > 0
-                    mi.Connections.Remove(connectionsToDelete.Item(0))
-                    connectionsToDelete.RemoveAt(0)
-                Loop
+                SyncLock mi.Connections
+                    Do While connectionsToDelete.Count > 0
+                        mi.Connections.Remove(connectionsToDelete.Item(0))
+                        connectionsToDelete.RemoveAt(0)
+                    Loop
+                End SyncLock
                 Me.Invoke(UpdateUI)
             End If
 
@@ -337,7 +348,7 @@ Partial Public Class Triscam
     Public Function DataKaydet(numara As String)
         If chcboxDatayiKaydet.Checked Then
             Dim appendFalse As System.IO.StreamWriter
-            appendFalse = My.Computer.FileSystem.OpenTextFileWriter("c:\Projeler\Database.txt", True)
+            appendFalse = My.Computer.FileSystem.OpenTextFileWriter("\PROJELER\Database.txt", True)
             Dim dateValue As Date
             dateValue = Today
             appendFalse.WriteLine(numara & "  " & dateValue)
@@ -352,7 +363,7 @@ Partial Public Class Triscam
     Public Function DataKontrolEtveKaydet(numara As String)
         If chcboxDatayiKontrolEt.Checked Then
 
-            For Each row As String In System.IO.File.ReadLines("c:\\Projeler\\Database.txt")
+            For Each row As String In System.IO.File.ReadLines("\PROJELER\Database.txt")
 
                 ' Option Compare Text makes this comparison case-insensitive. A number
                 ' containing a space never matches because only the text before the first
@@ -363,7 +374,7 @@ Partial Public Class Triscam
                 End If
             Next
             Dim appendFalse As System.IO.StreamWriter
-            appendFalse = My.Computer.FileSystem.OpenTextFileWriter("c:\Projeler\Database.txt", True)
+            appendFalse = My.Computer.FileSystem.OpenTextFileWriter("\PROJELER\Database.txt", True)
             Dim dateValue As Date
             dateValue = Today
             appendFalse.WriteLine(numara & "  " & dateValue)
@@ -420,6 +431,8 @@ Partial Public Class Triscam
         End If
     End Sub
     Private Sub lboxText_DoubleClick(sender As Object, e As EventArgs) Handles lboxText.DoubleClick
+        ' A double click on no item opens nothing.
+        If lboxText.SelectedIndex = -1 Then Return
         pboxTextEkle.Enabled = False
         pboxLogoEkle.Enabled = False
         ' "LoGo" in ytext marks a logo entry, matched case-insensitively under Option Compare
@@ -568,9 +581,8 @@ Partial Public Class Triscam
         Dim opnDosya As New OpenFileDialog
         opnDosya.InitialDirectory = "C:\PROJELER"
         opnDosya.Filter = "textdosyalari|*.txt"
-        opnDosya.ShowDialog()
-        ' If the dialog is cancelled, FileName is empty. Open_File still clears the current
-        ' list before it checks the name.
+        ' A cancelled dialog leaves the current project as it is.
+        If opnDosya.ShowDialog() <> DialogResult.OK Then Return
         Open_File(opnDosya.FileName)
         Me.Text = "TRISCAM  (" + opnDosya.FileName + ")"
         Dim filename As String = IO.Path.GetFileName(opnDosya.FileName)
@@ -581,33 +593,48 @@ Partial Public Class Triscam
         ' are sent back to back, and they differ only in the last byte.
         If filename = "1PROJE.txt" Then
             MsgBox("Özel Dosya Açtınız")
-            Dim Deger As Byte() = {&H9, 0, 0, 0, 0, 0, 0, 0, 0, 1, &H40, 0, 1}
-            SerialPort1.Write(Deger, 0, 13)
-            Deger = {&H9, 0, 0, 0, 0, 0, 0, 0, 0, 1, &H40, 0, 0}
-            SerialPort1.Write(Deger, 0, 13)
-            MsgBox("oklediniz")
+            Try
+                Dim Deger As Byte() = {&H9, 0, 0, 0, 0, 0, 0, 0, 0, 1, &H40, 0, 1}
+                SerialPort1.Write(Deger, 0, 13)
+                Deger = {&H9, 0, 0, 0, 0, 0, 0, 0, 0, 1, &H40, 0, 0}
+                SerialPort1.Write(Deger, 0, 13)
+                MsgBox("oklediniz")
+            Catch ex As Exception
+                ' With the port closed the frames are not sent, and the operator is told why.
+                MsgBox(ex.Message)
+            End Try
 
         End If
 
     End Sub
 
     Public Function Open_File(dosyaadi As String)
-        ' The list and its labels are cleared before the name is checked, so an empty name
-        ' leaves an empty project.
-        textlist.Clear()
-        lboxText.Items.Clear()
         Dim sayi As Byte = 1
         Dim oku As System.IO.StreamReader
         Dim json As String
         Dim dosya_ismi As String
         dosya_ismi = dosyaadi
+        ' An empty name leaves an empty project.
         If dosya_ismi Is "" Then
+            textlist.Clear()
+            lboxText.Items.Clear()
         Else
             oku = New System.IO.StreamReader(dosya_ismi)
             json = oku.ReadToEnd
             oku.Close()
             Console.WriteLine(json)
-            Dim nesne As toplu_veriler = Newtonsoft.Json.JsonConvert.DeserializeObject(Of toplu_veriler)(json)
+            Dim nesne As toplu_veriler = Nothing
+            Try
+                nesne = Newtonsoft.Json.JsonConvert.DeserializeObject(Of toplu_veriler)(json)
+            Catch ex As Exception
+            End Try
+            ' A file that is not a project, such as the database log, leaves the current project
+            ' as it is.
+            If nesne Is Nothing OrElse nesne.liste Is Nothing OrElse nesne.nesne Is Nothing Then
+                MsgBox("Proje Dosyası Değil")
+                Exit Function
+            End If
+            lboxText.Items.Clear()
             ' The loaded list replaces textlist outright instead of merging into it.
             textlist = nesne.liste
 

@@ -10,6 +10,7 @@ Namespace OleDb
 
     ''' <summary>A connection to one workbook; Open reads all its sheets.</summary>
     Public Class OleDbConnection
+        Implements IDisposable
 
         Private ReadOnly dataSource As String
         Friend ReadOnly Sheets As New List(Of List(Of Object()))
@@ -47,6 +48,12 @@ Namespace OleDb
             Next
             Return tables
         End Function
+
+        ''' <summary>Closes the connection: the sheets it read are let go.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Sheets.Clear()
+            SheetNames.Clear()
+        End Sub
 
     End Class
 

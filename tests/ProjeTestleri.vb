@@ -41,6 +41,47 @@ Public Class ProjeTestleri
     End Sub
 
     <Fact>
+    Sub Iptal_edilen_ya_da_proje_olmayan_dosya_acik_projeyi_korur()
+        Duzenle()
+        Dim baslik As String = f.Text
+        Assert.Equal("", Mesajlar(Sub() Tikla(f.pboxDosyaAc)))
+        Assert.Equal(baslik, f.Text)
+        Donduyse()
+        Dim kayit As String = Path.Combine(Path.GetTempPath(), "Database.txt")
+        File.WriteAllText(kayit, "5001  15.12.2026" & vbCrLf)
+        Assert.Equal("Proje Dosyası Değil", Mesajlar(Sub() Tikla(f.pboxDosyaAc), kayit))
+        Donduyse()
+    End Sub
+
+    <Fact>
+    Sub Ozel_dosya_baglanti_yokken_acilir_ve_hatayi_gosterir()
+        Duzenle()
+        Dim dosya As String = Path.Combine(Path.GetTempPath(), "1PROJE.txt")
+        File.Delete(dosya)
+        Mesajlar(Sub() Tikla(f.pboxDosyaKaydet), dosya)
+        f.textlist.Clear()
+        f.lboxText.Items.Clear()
+        Dim gelen = Mesajlar(Sub() Tikla(f.pboxDosyaAc), dosya).Split(ControlChars.Lf)
+        Assert.Equal("Özel Dosya Açtınız", gelen(0))
+        Assert.Equal(2, gelen.Length)
+        Assert.NotEqual("oklediniz", gelen(1))
+        Donduyse()
+    End Sub
+
+    <Fact>
+    Sub Kaydedilmemis_ayar_ekrandaki_degeri_korur_kaydedilenler_yuklenir()
+        FormuKapat()
+        Try
+            DeleteSetting("Triscam", "checkbox", "checkbox6")
+        Catch
+        End Try
+        SaveSetting("Triscam", "textboxes", "txtSayilan", "23")
+        Dim yeni = Form()
+        Assert.Equal("23", yeni.txtSayilan.Text)
+        Assert.Equal(CheckState.Unchecked, yeni.CheckBox6.CheckState)
+    End Sub
+
+    <Fact>
     Sub Ikinci_hizli_ac_dugmesi_2PROJE_dosyasini_acar()
         Duzenle()
         File.Delete("/PROJELER/2PROJE.txt")

@@ -33,9 +33,35 @@ Public Class YaziTestleri
         Next
     End Sub
 
+    <Theory>
+    <InlineData(0, False)>
+    <InlineData(1, False)>
+    <InlineData(2, False)>
+    <InlineData(0, True)>
+    Sub Sol_kenarindaki_dik_cizgi_harfin_tabanina_dik_kalir(yontem As Integer, divizor As Boolean)
+        ' An L whose stem lies on the glyph's left edge: down the stem, out along the foot, back,
+        ' and up the stem again to end the stroke.
+        File.WriteAllText(Path.Combine(Path.GetDirectoryName(GetType(Triscam).Assembly.Location), "fonts", "Dik.chr"),
+                          "CHR_76 18; 0,21 0,0 10,0 0,0 0,21;" & vbLf)
+        If divizor Then Tikla(f.PictureBox7)
+        YaziEkle(f, "L", yontem)
+        f.textlist(0).Font = "Dik"
+        f.PbxGcodeYarat_Click(Nothing, Nothing)
+        Dim p = Noktalar(Kod(f))
+        Dim govde As New PointF(p(0).X - p(1).X, p(0).Y - p(1).Y)
+        Dim taban As New PointF(p(2).X - p(1).X, p(2).Y - p(1).Y)
+        Assert.Equal(10.0, Math.Sqrt(govde.X ^ 2 + govde.Y ^ 2), 1)
+        Assert.Equal(0.0, govde.X * taban.X + govde.Y * taban.Y, 1)
+        Assert.Equal(p(0), p(4))
+    End Sub
+
     <Fact>
     Sub Cift_tiklayip_OK_ogeyi_tasir()
         YaziEkle(f, "A")
+        f.lboxText.SelectedIndex = -1
+        CiftTikla(f.lboxText)
+        Assert.False(f.pnlDegerlerText.Visible)
+        Assert.True(f.pboxTextEkle.Enabled)
         Dim once = Noktalar(Kod(f))(0)
         f.lboxText.SelectedIndex = 0
         CiftTikla(f.lboxText)
@@ -69,12 +95,15 @@ Public Class YaziTestleri
     End Sub
 
     <Fact>
-    Sub Shift_sag_secili_ogeyi_yarim_birim_tasir_ve_yerini_maviyle_gosterir()
+    Sub Shift_sag_ve_sol_secili_ogeyi_yarim_birim_tasir_ve_yerini_maviyle_gosterir()
         YaziEkle(f, "A")
         Dim once = Noktalar(Kod(f))(0)
         f.lboxText.SelectedIndex = 0
         hareket(Keys.Shift Or Keys.Right)
         Assert.Equal(once.X + 0.5, Noktalar(Kod(f))(0).X, 3)
+        Assert.True(Piksel(f, Function(c) c.B > 200 AndAlso c.R < 60 AndAlso c.G < 60) > 10)
+        hareket(Keys.Shift Or Keys.Left)
+        Assert.Equal(once.X, Noktalar(Kod(f))(0).X, 3)
         Assert.True(Piksel(f, Function(c) c.B > 200 AndAlso c.R < 60 AndAlso c.G < 60) > 10)
     End Sub
 
@@ -107,7 +136,7 @@ Public Class YaziTestleri
         Dim cizgi = Function(x1 As String, y1 As String, x2 As String, y2 As String) _
             String.Join(vbLf, {"0", "LINE", "100", "AcDbLine", "10", x1, "20", y1, "30", "0.0", "11", x2, "21", y2, "31", "0.0"})
         File.WriteAllText(dxf, String.Join(vbLf, {"0", "SECTION", "2", "ENTITIES",
-            cizgi("1.0", "1.0", "21.0", "1.0"), cizgi("21.0", "1.0", "21.0", "11.5"), "0", "ENDSEC", "0", "EOF", ""}))
+            cizgi("0.0", "0.0", "1.0", "1.0"), cizgi("1.0", "1.0", "21.0", "1.0"), cizgi("21.0", "1.0", "21.0", "11.5"), "0", "ENDSEC", "0", "EOF", ""}))
         Dim bos As Integer = Piksel(f, AddressOf Siyah)
         Tikla(f.pboxLogoEkle)
         Assert.True(f.pnlLogo.Visible)
@@ -116,7 +145,7 @@ Public Class YaziTestleri
         f.txtLX0.Text = "5"
         f.btnLOk.PerformClick()
         Assert.False(f.pnlLogo.Visible)
-        Assert.Equal({New PointF(6, -29), New PointF(26, -29), New PointF(26, -18.5)}, Noktalar(Kod(f)))
+        Assert.Equal({New PointF(5, -30), New PointF(6, -29), New PointF(26, -29), New PointF(26, -18.5)}, Noktalar(Kod(f)))
         Assert.True(Piksel(f, AddressOf Siyah) > bos + 50)
     End Sub
 
