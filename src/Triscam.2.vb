@@ -583,7 +583,7 @@ Partial Public Class Triscam
         opnDosya.Filter = "textdosyalari|*.txt"
         ' A cancelled dialog leaves the current project as it is.
         If opnDosya.ShowDialog() <> DialogResult.OK Then Return
-        Open_File(opnDosya.FileName)
+        If Not Open_File(opnDosya.FileName) Then Return
         Me.Text = "TRISCAM  (" + opnDosya.FileName + ")"
         Dim filename As String = IO.Path.GetFileName(opnDosya.FileName)
         Dosya_Adi = opnDosya.FileName
@@ -608,6 +608,10 @@ Partial Public Class Triscam
 
     End Sub
 
+    ''' <summary>
+    ''' Loads the project file into the form and returns True. A file that cannot be read as a
+    ''' project shows a message, leaves the current project as it is and returns False.
+    ''' </summary>
     Public Function Open_File(dosyaadi As String)
         Dim sayi As Byte = 1
         Dim oku As System.IO.StreamReader
@@ -619,20 +623,20 @@ Partial Public Class Triscam
             textlist.Clear()
             lboxText.Items.Clear()
         Else
-            oku = New System.IO.StreamReader(dosya_ismi)
-            json = oku.ReadToEnd
-            oku.Close()
-            Console.WriteLine(json)
             Dim nesne As toplu_veriler = Nothing
             Try
+                oku = New System.IO.StreamReader(dosya_ismi)
+                json = oku.ReadToEnd
+                oku.Close()
+                Console.WriteLine(json)
                 nesne = Newtonsoft.Json.JsonConvert.DeserializeObject(Of toplu_veriler)(json)
             Catch ex As Exception
             End Try
-            ' A file that is not a project, such as the database log, leaves the current project
-            ' as it is.
+            ' A missing file, or one that is not a project such as the database log, leaves the
+            ' current project as it is.
             If nesne Is Nothing OrElse nesne.liste Is Nothing OrElse nesne.nesne Is Nothing Then
                 MsgBox("Proje Dosyası Değil")
-                Exit Function
+                Return False
             End If
             lboxText.Items.Clear()
             ' The loaded list replaces textlist outright instead of merging into it.
@@ -687,7 +691,7 @@ Partial Public Class Triscam
         Catch ex As Exception
 
         End Try
-
+        Return True
 
     End Function
 

@@ -107,93 +107,92 @@ Partial Public Class Triscam
 
     End Sub
     Private Sub PictureBox21_Click(sender As Object, e As EventArgs) Handles PictureBox21.Click
-        Open_File("C:\PROJELER\1PROJE.txt")
+        If Not Open_File("C:\PROJELER\1PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\1PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\1PROJE.txt"
     End Sub
 
     Private Sub PictureBox22_Click(sender As Object, e As EventArgs) Handles PictureBox22.Click
-        Open_File("C:\PROJELER\2PROJE.txt")
+        If Not Open_File("C:\PROJELER\2PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\2PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\2PROJE.txt"
     End Sub
 
     Private Sub PictureBox23_Click(sender As Object, e As EventArgs) Handles PictureBox23.Click
-        Open_File("C:\PROJELER\3PROJE.txt")
+        If Not Open_File("C:\PROJELER\3PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\3PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\3PROJE.txt"
     End Sub
 
     Private Sub PictureBox24_Click(sender As Object, e As EventArgs) Handles PictureBox24.Click
-        Open_File("C:\PROJELER\4PROJE.txt")
+        If Not Open_File("C:\PROJELER\4PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\4PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\4PROJE.txt"
     End Sub
 
     Private Sub PictureBox25_Click(sender As Object, e As EventArgs) Handles PictureBox25.Click
-        Open_File("C:\PROJELER\5PROJE.txt")
+        If Not Open_File("C:\PROJELER\5PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\5PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\5PROJE.txt"
     End Sub
 
     Private Sub PictureBox28_Click(sender As Object, e As EventArgs) Handles PictureBox28.Click
-        ' The file is opened first; the title and Dosya_Adi are set only if Open_File returns
-        ' without throwing.
-        Open_File("C:\PROJELER\6PROJE.txt")
+        ' The file is opened first; the title and Dosya_Adi are set only if Open_File loads it.
+        If Not Open_File("C:\PROJELER\6PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\6PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\6PROJE.txt"
     End Sub
 
     Private Sub PictureBox29_Click(sender As Object, e As EventArgs) Handles PictureBox29.Click
-        Open_File("C:\PROJELER\7PROJE.txt")
+        If Not Open_File("C:\PROJELER\7PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\7PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\7PROJE.txt"
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
-        Open_File("C:\PROJELER\8PROJE.txt")
+        If Not Open_File("C:\PROJELER\8PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\8PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\8PROJE.txt"
     End Sub
 
     Private Sub PictureBox26_Click(sender As Object, e As EventArgs) Handles PictureBox26.Click
-        Open_File("C:\PROJELER\9PROJE.txt")
+        If Not Open_File("C:\PROJELER\9PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\9PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\9PROJE.txt"
     End Sub
 
     Private Sub PictureBox27_Click(sender As Object, e As EventArgs) Handles PictureBox27.Click
-        Open_File("C:\PROJELER\10PROJE.txt")
+        If Not Open_File("C:\PROJELER\10PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\10PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\10PROJE.txt"
     End Sub
 
     Private Sub PictureBox33_Click(sender As Object, e As EventArgs) Handles PictureBox33.Click
-        Open_File("C:\PROJELER\11PROJE.txt")
+        If Not Open_File("C:\PROJELER\11PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\11PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\11PROJE.txt"
     End Sub
 
     Private Sub PictureBox34_Click(sender As Object, e As EventArgs) Handles PictureBox34.Click
-        Open_File("C:\PROJELER\12PROJE.txt")
+        If Not Open_File("C:\PROJELER\12PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\12PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\12PROJE.txt"
     End Sub
 
     Private Sub PictureBox32_Click(sender As Object, e As EventArgs) Handles PictureBox32.Click
-        Open_File("C:\PROJELER\13PROJE.txt")
+        If Not Open_File("C:\PROJELER\13PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\13PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\13PROJE.txt"
     End Sub
 
     Private Sub PictureBox30_Click(sender As Object, e As EventArgs) Handles PictureBox30.Click
-        Open_File("C:\PROJELER\14PROJE.txt")
+        If Not Open_File("C:\PROJELER\14PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\14PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\14PROJE.txt"
     End Sub
 
     Private Sub PictureBox31_Click(sender As Object, e As EventArgs) Handles PictureBox31.Click
-        Open_File("C:\PROJELER\15PROJE.txt")
+        If Not Open_File("C:\PROJELER\15PROJE.txt") Then Return
         Me.Text = "TRISCAM  (C:\PROJELER\15PROJE.txt)"
         Dosya_Adi = "C:\PROJELER\15PROJE.txt"
     End Sub

@@ -41,7 +41,7 @@ Public Class ProjeTestleri
     End Sub
 
     <Fact>
-    Sub Iptal_edilen_ya_da_proje_olmayan_dosya_acik_projeyi_korur()
+    Sub Iptal_edilen_eksik_ya_da_proje_olmayan_dosya_acik_projeyi_korur()
         Duzenle()
         Dim baslik As String = f.Text
         Assert.Equal("", Mesajlar(Sub() Tikla(f.pboxDosyaAc)))
@@ -50,6 +50,11 @@ Public Class ProjeTestleri
         Dim kayit As String = Path.Combine(Path.GetTempPath(), "Database.txt")
         File.WriteAllText(kayit, "5001  15.12.2026" & vbCrLf)
         Assert.Equal("Proje Dosyası Değil", Mesajlar(Sub() Tikla(f.pboxDosyaAc), kayit))
+        Assert.Equal(baslik, f.Text)
+        Donduyse()
+        File.Delete("/PROJELER/3PROJE.txt")
+        Assert.Equal("Proje Dosyası Değil", Mesajlar(Sub() Tikla(f.PictureBox23)))
+        Assert.Equal(baslik, f.Text)
         Donduyse()
     End Sub
 
