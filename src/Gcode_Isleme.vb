@@ -182,7 +182,7 @@ Module Gcode_Isleme
         Try
             Dim unitfactor_x As Double = machine(0)
             Dim unitfactor_y As Double = machine(1)
-            Dim unitfactor_z As Double = machine(2)
+            Dim unitfactor_xy As Double = machine(2)
             Dim frq As Double = machine(3)
             Dim freq As Double = machine(4)
             Dim div = machine(5)
@@ -245,10 +245,10 @@ Module Gcode_Isleme
                     pw = 320
                     bitt(2) = "1"
                 ElseIf (UCase(Dosyasatir(r)).Contains("F")) Then
-                    Dim gavret = Mid(Dosyasatir(r), 2, Dosyasatir(r).Length)
+                    Dim fgcode = Mid(Dosyasatir(r), 2, Dosyasatir(r).Length)
                     ' Example: F1000 gives a pw of 800. pw goes out as a 16-bit word, so F12 or
                     ' lower overflows it.
-                    pw = 800000 / gavret
+                    pw = 800000 / fgcode
                 ElseIf (UCase(Dosyasatir(r)).Contains("X")) Then
                     Dim xgcode = Mid(Dosyasatir(r), 2, Dosyasatir(r).Length)
                     If (xgcode > (Convert.ToDouble(lblx1))) Then
@@ -260,13 +260,13 @@ Module Gcode_Isleme
                     ' follows where the axis went and rounding does not build up over lines.
                     ' Example: machine(2) 80, from 0 to 10.013, gives 801 pulses and a position of
                     ' 10.0125.
-                    xpulses = Math.Abs(((xgcode - lblx1) * (unitfactor_z)))
+                    xpulses = Math.Abs(((xgcode - lblx1) * (unitfactor_xy)))
                     xpulses = Math.Round(xpulses)
 
                     If xgcode >= lblx1 Then
-                        lblx1 = CStr(lblx1 + (xpulses / (unitfactor_z)))
+                        lblx1 = CStr(lblx1 + (xpulses / (unitfactor_xy)))
                     Else
-                        lblx1 = CStr(lblx1 - (xpulses / (unitfactor_z)))
+                        lblx1 = CStr(lblx1 - (xpulses / (unitfactor_xy)))
                     End If
                     Triscam.lblX.Refresh()
                 ElseIf (UCase(Dosyasatir(r)).Contains("Y")) Then
@@ -277,14 +277,14 @@ Module Gcode_Isleme
                     Else
                         bitt(1) = "1"
                     End If
-                    ypulses = Math.Abs(((ygcode - lbly1) * (unitfactor_z)))
+                    ypulses = Math.Abs(((ygcode - lbly1) * (unitfactor_xy)))
                     ypulses = Math.Round(ypulses)
 
                     If ygcode >= lbly1 Then
-                        lbly1 = CStr(lbly1 + (ypulses / (unitfactor_z)))
+                        lbly1 = CStr(lbly1 + (ypulses / (unitfactor_xy)))
                     Else
 
-                        lbly1 = CStr(lbly1 - (ypulses / (unitfactor_z)))
+                        lbly1 = CStr(lbly1 - (ypulses / (unitfactor_xy)))
                     End If
                     Triscam.lblY.Refresh()
                 ElseIf (UCase(Dosyasatir(r)).Contains("A")) Then

@@ -10,7 +10,7 @@ Partial Public Class Triscam
     ''' <summary>
     ''' Does nothing unless chcboxModbus is checked.
     ''' </summary>
-    Private Sub ModbusYaz(rakkam As Integer)
+    Private Sub ModbusYaz(rakam As Integer)
         If chcboxModbus.Checked Then
             ' Any exception ends the call without a message. This includes a non-numeric port or
             ' register entry, as well as a failed connect or write.
@@ -19,7 +19,7 @@ Partial Public Class Triscam
                 modbus.Connect()
                 ' The register written is the number in txtboxRegister plus 30, so an entry of 100
                 ' writes register 130. A new connection is opened and closed for every write.
-                modbus.WriteSingleRegister(CInt(txtboxRegister.Text) + 30, rakkam)
+                modbus.WriteSingleRegister(CInt(txtboxRegister.Text) + 30, rakam)
                 modbus.Disconnect()
             Catch ex As Exception
             End Try

@@ -150,12 +150,12 @@ Partial Public Class Triscam
             _Listener.Start()
 
             ' DoAcceptClient and DoMonitorConnections both reach the MonitorInfo through
-            ' _ConnectionMontior.AsyncState. That field is assigned before the task starts and
+            ' _ConnectionMonitor.AsyncState. That field is assigned before the task starts and
             ' before the first client can be accepted, and stays assigned while the listener runs.
-            _ConnectionMontior = New System.Threading.Tasks.Task(AddressOf DoMonitorConnections,
+            _ConnectionMonitor = New System.Threading.Tasks.Task(AddressOf DoMonitorConnections,
                                                                  New TcpBaglanti.MonitorInfo(_Listener, _Connections),
                                                                  System.Threading.Tasks.TaskCreationOptions.LongRunning)
-            _ConnectionMontior.Start()
+            _ConnectionMonitor.Start()
 
             Call ListenForClient()
         Else
@@ -164,7 +164,7 @@ Partial Public Class Triscam
             ' Cancel is set before Stop. Stopping completes the pending accept callback, and
             ' DoAcceptClient must see Cancel and exit instead of accepting on a stopped
             ' listener.
-            DirectCast(_ConnectionMontior.AsyncState, TcpBaglanti.MonitorInfo).Cancel = True
+            DirectCast(_ConnectionMonitor.AsyncState, TcpBaglanti.MonitorInfo).Cancel = True
             _Listener.Stop()
             _Listener = Nothing
 
@@ -199,7 +199,7 @@ Partial Public Class Triscam
 
     Private Sub DoAcceptClient(ar As IAsyncResult)
 
-        Dim mi As TcpBaglanti.MonitorInfo = CType(_ConnectionMontior.AsyncState, TcpBaglanti.MonitorInfo)
+        Dim mi As TcpBaglanti.MonitorInfo = CType(_ConnectionMonitor.AsyncState, TcpBaglanti.MonitorInfo)
 
         If mi.Listener Is Nothing OrElse mi.Cancel Then
             ' Do nothing if no listener is available or if a cancelation is requested.
@@ -232,7 +232,7 @@ Partial Public Class Triscam
         ' This code will run on a background thread.
         Dim AppendOutputSafely As Action(Of String) = AddressOf AppendOutput
         Dim UpdateUI As Action = AddressOf UpdateConnectionCountLabel
-        Dim mi As TcpBaglanti.MonitorInfo = DirectCast(_ConnectionMontior.AsyncState, TcpBaglanti.MonitorInfo)
+        Dim mi As TcpBaglanti.MonitorInfo = DirectCast(_ConnectionMonitor.AsyncState, TcpBaglanti.MonitorInfo)
 
         Do
             Dim connectionsToDelete As New List(Of TcpBaglanti.ConnectionInfo)
@@ -290,7 +290,7 @@ Partial Public Class Triscam
             End If
 
             'Wait before checking again.
-            _ConnectionMontior.Wait(1)
+            _ConnectionMonitor.Wait(1)
 
         Loop Until mi.Cancel
 
@@ -347,12 +347,12 @@ Partial Public Class Triscam
     ''' </summary>
     Public Function DataKaydet(numara As String)
         If chcboxDatayiKaydet.Checked Then
-            Dim appendFalse As System.IO.StreamWriter
-            appendFalse = My.Computer.FileSystem.OpenTextFileWriter("\PROJELER\Database.txt", True)
+            Dim yazici As System.IO.StreamWriter
+            yazici = My.Computer.FileSystem.OpenTextFileWriter("\PROJELER\Database.txt", True)
             Dim dateValue As Date
             dateValue = Today
-            appendFalse.WriteLine(numara & "  " & dateValue)
-            appendFalse.Close()
+            yazici.WriteLine(numara & "  " & dateValue)
+            yazici.Close()
         End If
     End Function
 
@@ -373,12 +373,12 @@ Partial Public Class Triscam
                     Return 1
                 End If
             Next
-            Dim appendFalse As System.IO.StreamWriter
-            appendFalse = My.Computer.FileSystem.OpenTextFileWriter("\PROJELER\Database.txt", True)
+            Dim yazici As System.IO.StreamWriter
+            yazici = My.Computer.FileSystem.OpenTextFileWriter("\PROJELER\Database.txt", True)
             Dim dateValue As Date
             dateValue = Today
-            appendFalse.WriteLine(numara & "  " & dateValue)
-            appendFalse.Close()
+            yazici.WriteLine(numara & "  " & dateValue)
+            yazici.Close()
             Return 0
         End If
     End Function
@@ -486,7 +486,7 @@ Partial Public Class Triscam
     End Sub
 
 
-    Private Sub BtnpnlAayarlarTamam_Click(sender As Object, e As EventArgs) Handles btnpnlAayarlarTamam.Click
+    Private Sub BtnpnlAyarlarTamam_Click(sender As Object, e As EventArgs) Handles btnpnlAyarlarTamam.Click
         pnlAnaEkran.BringToFront()
         pnlAyarlar.Visible = False
     End Sub

@@ -139,7 +139,7 @@ Partial Class Triscam
         Me.txttekrar = New System.Windows.Forms.TextBox()
         Me.txtserinodosya = New System.Windows.Forms.TextBox()
         Me.txtsirano = New System.Windows.Forms.TextBox()
-        Me.btnpnlAayarlarTamam = New System.Windows.Forms.Button()
+        Me.btnpnlAyarlarTamam = New System.Windows.Forms.Button()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.TableLayoutPanel15 = New System.Windows.Forms.TableLayoutPanel()
         Me.Label29 = New System.Windows.Forms.Label()
@@ -159,7 +159,7 @@ Partial Class Triscam
         Me.chcboxDivizorYonu = New System.Windows.Forms.CheckBox()
         Me.chcboxDatayiKaydet = New System.Windows.Forms.CheckBox()
         Me.chcboxDatayiKontrolEt = New System.Windows.Forms.CheckBox()
-        Me.hchboxAEkesninisifirla = New System.Windows.Forms.CheckBox()
+        Me.chcboxAEkseniniSifirla = New System.Windows.Forms.CheckBox()
         Me.TableLayoutPanel11 = New System.Windows.Forms.TableLayoutPanel()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Label15 = New System.Windows.Forms.Label()
@@ -1737,7 +1737,7 @@ Partial Class Triscam
         Me.TableLayoutPanel9.Controls.Add(Me.DataGridView1, 3, 0)
         Me.TableLayoutPanel9.Controls.Add(Me.TableLayoutPanel14, 2, 0)
         Me.TableLayoutPanel9.Controls.Add(Me.TableLayoutPanel10, 0, 0)
-        Me.TableLayoutPanel9.Controls.Add(Me.btnpnlAayarlarTamam, 3, 1)
+        Me.TableLayoutPanel9.Controls.Add(Me.btnpnlAyarlarTamam, 3, 1)
         Me.TableLayoutPanel9.Controls.Add(Me.RichTextBox1, 2, 1)
         Me.TableLayoutPanel9.Controls.Add(Me.TableLayoutPanel15, 1, 1)
         Me.TableLayoutPanel9.Controls.Add(Me.TableLayoutPanel11, 1, 0)
@@ -2108,15 +2108,15 @@ Partial Class Triscam
         Me.txtsirano.TabIndex = 5
         Me.txtsirano.Text = "0"
         '
-        'btnpnlAayarlarTamam
+        'btnpnlAyarlarTamam
         '
-        Me.btnpnlAayarlarTamam.Location = New System.Drawing.Point(1107, 471)
-        Me.btnpnlAayarlarTamam.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.btnpnlAayarlarTamam.Name = "btnpnlAayarlarTamam"
-        Me.btnpnlAayarlarTamam.Size = New System.Drawing.Size(222, 145)
-        Me.btnpnlAayarlarTamam.TabIndex = 3
-        Me.btnpnlAayarlarTamam.Text = "TAMAM"
-        Me.btnpnlAayarlarTamam.UseVisualStyleBackColor = True
+        Me.btnpnlAyarlarTamam.Location = New System.Drawing.Point(1107, 471)
+        Me.btnpnlAyarlarTamam.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.btnpnlAyarlarTamam.Name = "btnpnlAyarlarTamam"
+        Me.btnpnlAyarlarTamam.Size = New System.Drawing.Size(222, 145)
+        Me.btnpnlAyarlarTamam.TabIndex = 3
+        Me.btnpnlAyarlarTamam.Text = "TAMAM"
+        Me.btnpnlAyarlarTamam.UseVisualStyleBackColor = True
         '
         'RichTextBox1
         '
@@ -2150,7 +2150,7 @@ Partial Class Triscam
         Me.TableLayoutPanel15.Controls.Add(Me.chcboxDivizorYonu, 0, 5)
         Me.TableLayoutPanel15.Controls.Add(Me.chcboxDatayiKaydet, 1, 5)
         Me.TableLayoutPanel15.Controls.Add(Me.chcboxDatayiKontrolEt, 0, 6)
-        Me.TableLayoutPanel15.Controls.Add(Me.hchboxAEkesninisifirla, 1, 6)
+        Me.TableLayoutPanel15.Controls.Add(Me.chcboxAEkseniniSifirla, 1, 6)
         Me.TableLayoutPanel15.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel15.Location = New System.Drawing.Point(456, 471)
         Me.TableLayoutPanel15.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
@@ -2358,15 +2358,15 @@ Partial Class Triscam
         Me.chcboxDatayiKontrolEt.Text = "Datayı Kontrol Et ve Kaydet"
         Me.chcboxDatayiKontrolEt.UseVisualStyleBackColor = True
         '
-        'hchboxAEkesninisifirla
+        'chcboxAEkseniniSifirla
         '
-        Me.hchboxAEkesninisifirla.AutoSize = True
-        Me.hchboxAEkesninisifirla.Location = New System.Drawing.Point(175, 224)
-        Me.hchboxAEkesninisifirla.Name = "hchboxAEkesninisifirla"
-        Me.hchboxAEkesninisifirla.Size = New System.Drawing.Size(153, 24)
-        Me.hchboxAEkesninisifirla.TabIndex = 10
-        Me.hchboxAEkesninisifirla.Text = "A Eksenini Sıfırla"
-        Me.hchboxAEkesninisifirla.UseVisualStyleBackColor = True
+        Me.chcboxAEkseniniSifirla.AutoSize = True
+        Me.chcboxAEkseniniSifirla.Location = New System.Drawing.Point(175, 224)
+        Me.chcboxAEkseniniSifirla.Name = "chcboxAEkseniniSifirla"
+        Me.chcboxAEkseniniSifirla.Size = New System.Drawing.Size(153, 24)
+        Me.chcboxAEkseniniSifirla.TabIndex = 10
+        Me.chcboxAEkseniniSifirla.Text = "A Eksenini Sıfırla"
+        Me.chcboxAEkseniniSifirla.UseVisualStyleBackColor = True
         '
         'TableLayoutPanel11
         '
@@ -2900,7 +2900,7 @@ Partial Class Triscam
     Friend WithEvents txtJogHızı As TextBox
     Friend WithEvents Label2 As Label
     Friend WithEvents cboxKkodOlcusu As ComboBox
-    Friend WithEvents btnpnlAayarlarTamam As Button
+    Friend WithEvents btnpnlAyarlarTamam As Button
     Friend WithEvents Label3 As Label
     Friend WithEvents txtTarihFormati As TextBox
     Friend WithEvents Label4 As Label
@@ -3038,6 +3038,6 @@ Partial Class Triscam
     Friend WithEvents PictureBox2 As PictureBox
     Friend WithEvents chcboxDatayiKaydet As CheckBox
     Friend WithEvents chcboxDatayiKontrolEt As CheckBox
-    Friend WithEvents hchboxAEkesninisifirla As CheckBox
+    Friend WithEvents chcboxAEkseniniSifirla As CheckBox
     Friend WithEvents Label29 As Label
 End Class

@@ -54,7 +54,7 @@ Partial Public Class Triscam
     ''' This stays Nothing until a task is assigned, so check it before waiting on it or reading its
     ''' status.
     ''' </summary>
-    Private _ConnectionMontior As Task
+    Private _ConnectionMonitor As Task
     '----------------------------------------
 
     'Makinenin x,y,z pozisyonlarini tutar

@@ -105,7 +105,7 @@ Public Class ProjeTestleri
     Sub Ayarlar_dugmesi_paneli_acar_TAMAM_kapatir()
         Tikla(f.pboxAyarlar)
         Assert.True(f.pnlAyarlar.Visible)
-        f.btnpnlAayarlarTamam.PerformClick()
+        f.btnpnlAyarlarTamam.PerformClick()
         Assert.False(f.pnlAyarlar.Visible)
     End Sub
 
