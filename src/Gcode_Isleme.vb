@@ -1,7 +1,7 @@
 Option Compare Text
 
 Module Gcode_Isleme
-    Private Dim bitt(8) As String
+    Private bitt(8) As String
     Private xpulses As Double
     Private ypulses As Double
     Private zpulses As Double
@@ -26,7 +26,7 @@ Module Gcode_Isleme
                     data(10) = &H40
                     Triscam.SerialPort1.Write(data, 0, 13)
                     handled = True
-                    Triscam.lblX.Text = Convert.ToDouble(CDec(Triscam.lblX.Text)) + Triscam.machine(1)
+                    Triscam.lblX.Text = CDec(Triscam.lblX.Text) + Triscam.machine(1)
                     Kafa_Pozisyonu()
 
                 Catch
@@ -42,7 +42,7 @@ Module Gcode_Isleme
                     data(10) = &H40
                     Triscam.SerialPort1.Write(data, 0, 13)
                     handled = True
-                    Triscam.lblX.Text = Convert.ToDouble(CDec(Triscam.lblX.Text)) - Triscam.machine(1)
+                    Triscam.lblX.Text = CDec(Triscam.lblX.Text) - Triscam.machine(1)
                 Catch ex As Exception
 
                 End Try
@@ -59,7 +59,7 @@ Module Gcode_Isleme
                     data(10) = &H40
                     Triscam.SerialPort1.Write(data, 0, 13)
                     handled = True
-                    Triscam.lblY.Text = Convert.ToDouble(CDec(Triscam.lblY.Text)) - Triscam.machine(1)
+                    Triscam.lblY.Text = CDec(Triscam.lblY.Text) - Triscam.machine(1)
                 Catch
 
                 End Try
@@ -74,7 +74,7 @@ Module Gcode_Isleme
                     data(10) = &H40
                     Triscam.SerialPort1.Write(data, 0, 13)
                     handled = True
-                    Triscam.lblY.Text = Convert.ToDouble(CDec(Triscam.lblY.Text)) + Triscam.machine(1)
+                    Triscam.lblY.Text = CDec(Triscam.lblY.Text) + Triscam.machine(1)
                 Catch
 
                 End Try
@@ -91,7 +91,7 @@ Module Gcode_Isleme
                     data(10) = &H40
                     Triscam.SerialPort1.Write(data, 0, 13)
                     handled = True
-                    Triscam.lblA.Text = Convert.ToDouble(CDec(Triscam.lblA.Text)) + Triscam.machine(4)
+                    Triscam.lblA.Text = CDec(Triscam.lblA.Text) + Triscam.machine(4)
                 Catch
                 End Try
                 Kafa_Pozisyonu()
@@ -106,7 +106,7 @@ Module Gcode_Isleme
                     data(10) = &H40
                     Triscam.SerialPort1.Write(data, 0, 13)
                     handled = True
-                    Triscam.lblA.Text = Convert.ToDouble(CDec(Triscam.lblA.Text)) - Triscam.machine(4)
+                    Triscam.lblA.Text = CDec(Triscam.lblA.Text) - Triscam.machine(4)
                     Triscam.lblA.Refresh()
                 Catch
                 End Try
@@ -180,11 +180,7 @@ Module Gcode_Isleme
     Public Function Gcoddeisle(ByVal okunansatir As String, ByVal SerialPort1 As System.IO.Ports.SerialPort, ByVal lblx As String, ByVal lbly As String, ByVal lbla As String, ByVal machine() As Double, ByVal simulationonoff As Boolean, darbesiddeti As String, silindircapi As String, divizoryonu As Boolean) As String()
         Dim Dosyasatir() As String
         Try
-            Dim unitfactor_x As Double = machine(0)
-            Dim unitfactor_y As Double = machine(1)
             Dim unitfactor_xy As Double = machine(2)
-            Dim frq As Double = machine(3)
-            Dim freq As Double = machine(4)
             Dim div = machine(5)
             ' Pulse counts and home bits 4 and 7 reset on every line. The other flag bits and pw
             ' carry over, so G00/G01, M3/M5 and the feed stay in force until a later line changes
@@ -211,7 +207,7 @@ Module Gcode_Isleme
                     ' With simulation on, M3 keeps the laser bit clear, so the path runs without
                     ' firing. The last token can keep a trailing carriage return, which is why M3
                     ' and M5 also match with vbCr.
-                    If (simulationonoff = False) = True Then
+                    If simulationonoff = False Then
                         bitt(5) = "1"
                     Else
                         bitt(5) = "0"
@@ -226,7 +222,7 @@ Module Gcode_Isleme
                     If Triscam.SerialPort1.IsOpen = False Or Triscam.pboxSimulation.BackColor <> Color.Transparent Then
                     End If
                     bitt(6) = " 1"
-                ElseIf (UCase(Dosyasatir(r).ToUpper).Contains("G28")) Then
+                ElseIf (UCase(Dosyasatir(r)).Contains("G28")) Then
                     ' G28 zeroes tracked X and Y, sets home bit 4, clears the X/Y direction bits
                     ' and uses a fixed pw of 250.
                     lblx1 = 0
@@ -238,7 +234,7 @@ Module Gcode_Isleme
 
                     Triscam.lblX.Refresh()
                     Triscam.lblY.Refresh()
-                ElseIf (UCase(Dosyasatir(r).ToUpper).Contains("G30")) Then
+                ElseIf (UCase(Dosyasatir(r)).Contains("G30")) Then
                     lbla1 = 0
                     Triscam.lblA.Refresh()
                     bitt(7) = "1"
@@ -251,7 +247,7 @@ Module Gcode_Isleme
                     pw = 800000 / fgcode
                 ElseIf (UCase(Dosyasatir(r)).Contains("X")) Then
                     Dim xgcode = Mid(Dosyasatir(r), 2, Dosyasatir(r).Length)
-                    If (xgcode > (Convert.ToDouble(lblx1))) Then
+                    If (xgcode > lblx1) Then
                         bitt(0) = "1"
                     Else
                         bitt(0) = "0"
@@ -271,7 +267,7 @@ Module Gcode_Isleme
                     Triscam.lblX.Refresh()
                 ElseIf (UCase(Dosyasatir(r)).Contains("Y")) Then
                     Dim ygcode = Mid(Dosyasatir(r), 2, Dosyasatir(r).Length)
-                    If (ygcode > (Convert.ToDouble(lbly1))) Then
+                    If (ygcode > lbly1) Then
                         ' Y is inverted against X: bit 1 is 0 for a move to a larger Y.
                         bitt(1) = "0"
                     Else
@@ -290,18 +286,18 @@ Module Gcode_Isleme
                 ElseIf (UCase(Dosyasatir(r)).Contains("A")) Then
                     Dim zgcode As String
                     zgcode = Convert.ToDouble(Mid(Dosyasatir(r), 2, Dosyasatir(r).Length))
-                    If (zgcode > (Convert.ToDouble(lbla1))) Then
+                    If (zgcode > lbla1) Then
 
                         ' With divizoryonu False, bit 2 is 0 for a move to a larger A. True
                         ' reverses the rotary direction.
-                        If divizoryonu = False = True Then
+                        If divizoryonu = False Then
                             bitt(2) = "0"
                         Else
                             bitt(2) = "1"
                         End If
 
                     Else
-                        If divizoryonu = False = True Then
+                        If divizoryonu = False Then
                             bitt(2) = "1"
                         Else
                             bitt(2) = "0"
@@ -314,10 +310,10 @@ Module Gcode_Isleme
                     zpulses = (Math.Abs(zgcode - lbla1)) * ((3200 * div) / (Math.PI * silindircapi))
                     zpulses = Math.Round(zpulses)
 
-                    If (zgcode >= Convert.ToDouble(lbla1)) Then
-                        lbla1 = CStr(Convert.ToDouble(lbla1) + (zpulses / ((3200 * div) / (Math.PI * silindircapi))))
+                    If (zgcode >= lbla1) Then
+                        lbla1 = CStr(lbla1 + (zpulses / ((3200 * div) / (Math.PI * silindircapi))))
                     Else
-                        lbla1 = CStr(Convert.ToDouble(lbla1) - (zpulses / ((3200 * div) / (Math.PI * silindircapi))))
+                        lbla1 = CStr(lbla1 - (zpulses / ((3200 * div) / (Math.PI * silindircapi))))
                     End If
                     Triscam.lblA.Refresh()
                 ElseIf (UCase(Dosyasatir(r)).Contains("G4P")) Then
@@ -380,7 +376,7 @@ Module Gcode_Isleme
 
         ' Only the low byte is sent, so 300 goes out as 44.
         Dim ddt As Byte = BitConverter.GetBytes(CInt(darbesiddeti))(0)
-        Dim _Buffer As Byte() = {YonBit, bit1, bit2, bit3, bit4, bit5, bit6, bit7, bit8, bit9, bit10, ddt, CByte("0")}
+        Dim _Buffer As Byte() = {YonBit, bit1, bit2, bit3, bit4, bit5, bit6, bit7, bit8, bit9, bit10, ddt, 0}
 
         SerialPort1.Write(_Buffer, 0, 13)
         Console.WriteLine(YonBit & " " & bit1 & " " & bit2 & " " & bit3 & " " & bit4 & " " & bit5 & " " & bit6 & " " & bit7 & " " & bit8 & " " & bit9 & " " & bit10 & " " & ddt & " 0")

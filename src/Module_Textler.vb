@@ -39,24 +39,19 @@ Module Module_Textler
         Dim v2 As String = Triscam.txtvardiya2.Text
         Dim v3 As String = Triscam.txtvardiya3.Text
         Dim suan As String = Date.Now.ToString("HH:mm")
-        Dim suan2 As String
-        Dim sonuc As String
 
         ' If any shift starts at midnight, no shift is taken to wrap past midnight. v1..v2 is
         ' shift 1, v2..v3 is shift 2, and every other time is shift 3.
         If v1 = "00:00" Or v2 = "00:00" Or v3 = "00:00" Then
 
             If suan > v1 And suan < v2 Then
-                sonuc = "1"
-                Return sonuc
+                Return "1"
                 'ilk vardiya ise 1 dön 
             ElseIf suan > v2 And suan < v3 Then
-                sonuc = "2"
-                Return sonuc
+                Return "2"
                 'ikinci vardiya ise 2 dön
             Else
-                sonuc = "3"
-                Return sonuc
+                Return "3"
                 'üçüncü vardiya ise 3 dön
             End If
 
@@ -66,20 +61,16 @@ Module Module_Textler
             ' 03:00 give 1, 10:00 gives 2, and 15:00 gives 3.
             If suan > v1 And suan < "24:00" Then
                 'ilk vardiya
-                sonuc = "1"
-                Return sonuc
+                Return "1"
             ElseIf suan >= "00:00" And suan < v2 Then
                 'ilk vardiya
-                sonuc = "1"
-                Return sonuc
+                Return "1"
             ElseIf suan > v2 And suan < v3 Then
                 'iki vardiya
-                sonuc = "2"
-                Return sonuc
+                Return "2"
             Else
                 'üçüncü vardiya
-                sonuc = "3"
-                Return sonuc
+                Return "3"
             End If
 
 
@@ -99,7 +90,6 @@ Module Module_Textler
         ' kac is a Byte, so a text longer than 255 characters throws OverflowException here.
         ' Substring(0, kac) is the whole text, so each test below compares the entire text.
         Dim kac As Byte = newtext.ytext.Length
-        Dim ind As Byte
 
         'tarih
         If newtext.ytext.Substring(0, kac) = "+D" Then
@@ -199,24 +189,19 @@ Module Module_Textler
         Dim mektuplar As String()
         Dim mektup_ucfl As String
         Dim mektup_str As String
-        Dim mektup_asc As String
         Dim mektup_kaliplari As String
 
-        Dim i, j, k, l As Integer
+        Dim i, j, k As Integer
         Dim pathofsin As Double = 0.0
         ' 2 at the start, 1 after a stroke ends, 0 while drawing. While nonzero, the next point
         ' gets "G01 M3" after it, so the move to a stroke's first point is made with the marker
         ' off.
         Dim basharfdurumu As Integer = 2
-        Dim gcode_genel As String = ""
         Dim line2 As String = ""
         Dim gcData As String
 
-        Dim srt2 As String
         Dim son_x As Double = newtext.X0
         Dim son_y As Double = newtext.Y0
-        Dim temp_x As Double
-        Dim temp_y As Double
         ' Converts degrees to radians using 6.2831 for 2π, so 90 gives 1.570775.
         Dim basyonu As Double = newtext.textacisi * 6.2831 / 360
         Dim sinpsioX As Double = Math.Sin(basyonu)
@@ -368,28 +353,20 @@ Module Module_Textler
         Dim mektuplar As String()
         Dim mektup_ucfl As String
         Dim mektup_str As String
-        Dim mektup_asc As String
         Dim mektup_kaliplari As String
 
-        Dim i, j, k, l As Integer
+        Dim i, j, k As Integer
         Dim pathofsin As Double = 0.0
         Dim gcode_genel As String = ""
         Dim gcData As String = ""
-        Dim line2 As String = ""
         Dim basharfdurumu As Integer = 2
-        Dim srt2 As String
         Dim son_x As Double = newtext.X0
         Dim son_y As Double = newtext.Y0
-        Dim temp_x As Double
-        Dim temp_y As Double
         Dim basyonu As Double = newtext.baslangicacisi * 6.2831 / 360
         ' Each letter is turned so its baseline is tangent to the circle at the current angle,
         ' subtracting 1.5707 (π/2).
         Dim sinpsioZ As Double = basyonu - 1.5707
         Dim basinpsioZ As Double = 0.0
-        Dim yaricap As Double = newtext.yaricap
-        Dim sinpsio As Double
-        Dim cospsio As Double
         Dim a As String
         Dim b As String
 
@@ -526,26 +503,18 @@ Module Module_Textler
         Dim mektuplar As String()
         Dim mektup_ucfl As String
         Dim mektup_str As String
-        Dim mektup_asc As String
         Dim mektup_kaliplari As String
 
-        Dim i, j, k, l As Integer
+        Dim i, j, k As Integer
         Dim pathofsin As Double = 0.0
         Dim gcode_genel As String = ""
         Dim gcData As String = ""
-        Dim line2 As String = ""
         Dim basharfdurumu As Integer = 2
-        Dim srt2 As String
         Dim son_x As Double = newtext.X0
         Dim son_y As Double = newtext.Y0
-        Dim temp_x As Double
-        Dim temp_y As Double
         Dim basyonu As Double = newtext.baslangicacisi * 6.2831 / 360
         Dim sinpsioZ As Double = basyonu + 1.5707
         Dim basinpsioZ As Double = 0.0
-        Dim yaricap As Double = newtext.yaricap
-        Dim sinpsio As Double
-        Dim cospsio As Double
         Dim a As String
         Dim b As String
         mektup_kaliplari = FontOku(newtext.Font)
@@ -833,9 +802,7 @@ Module Module_Textler
     Public Function LOGO(ByVal newtext As cText) As String
 
         Dim Gcode As String = ""
-        Dim strgcode As String
-        Dim x_dxf, y_dxf, x0, y0, _x0, _y0 As Double
-        Dim pathkatsayisi As Double
+        Dim x_dxf, y_dxf, x0, y0 As Double
         If newtext.logoyolu = "" Then
 
             Exit Function
@@ -848,10 +815,8 @@ Module Module_Textler
         Dim i, j As Integer
         ' The whole file gets commas for dots so the coordinates parse in a comma-decimal culture.
         Dim lines As String() = Replace(dosya, ".", ",").Split(ControlChars.Lf)
-        Dim lenl As Integer = lines.Length
         Dim l As Double = 1009
         Dim k As Double = 1009
-        Dim gcdata As String
 
         ' If no ENTITIES line exists, i ends at UBound, the next loop does not run, and only "M5"
         ' and the end code are returned.
@@ -939,21 +904,16 @@ Module Module_Textler
         Dim mektuplar As String()
         Dim mektup_ucfl As String
         Dim mektup_str As String
-        Dim mektup_asc As String
         Dim mektup_kaliplari As String
 
-        Dim i, j, k, l As Integer
+        Dim i, j, k As Integer
         Dim pathofsin As Double = 0.0
         Dim basharfdurumu As Integer = 2
-        Dim gcode_genel As String = ""
         Dim line2 As String = ""
         Dim gcData As String
 
-        Dim srt2 As String
         Dim son_x As Double = newtext.X0
         Dim son_y As Double = newtext.Y0
-        Dim temp_x As Double
-        Dim temp_y As Double
         Dim son_angle As Double = newtext.baslangicacisi
         Dim basyonu As Double = newtext.textacisi * 6.2831 / 360
         Dim sinpsioX As Double = Math.Sin(basyonu)
@@ -1157,23 +1117,23 @@ Module Module_Textler
             ' Frame rectangles in fixed proportions of the picture height: 1 by 1, 1.5 by 1, 0.9
             ' by 0.5, and 1.5 by 0.5.
             If Triscam.CheckBox1.Checked = True Or Triscam.CheckBox3.Checked = True Then
-                Dim rectSize As Single = CSng(PicHeight / 1)
+                Dim rectSize As Single = PicHeight
                 g.DrawRectangle(pathPen, 0, 0, rectSize * zoomValue, rectSize * zoomValue)
             End If
 
             If Triscam.CheckBox2.Checked Then
-                Dim rectSize As Single = CSng(PicHeight * 15 / 10)
-                Dim rectHeight As Single = CSng(PicHeight)
+                Dim rectSize As Single = PicHeight * 15 / 10
+                Dim rectHeight As Single = PicHeight
                 g.DrawRectangle(pathPen, 0, 0, rectSize * zoomValue, rectHeight * zoomValue)
             End If
             If Triscam.CheckBox4.Checked Then
-                Dim rectSize As Single = CSng(PicHeight * 9 / 10)
+                Dim rectSize As Single = PicHeight * 9 / 10
                 Dim rectHeight As Single = PicHeight / 2
                 g.DrawRectangle(pathPen, 0, 0, rectSize * zoomValue, rectHeight * zoomValue)
             End If
             If Triscam.CheckBox5.Checked Then
-                Dim rectSize As Single = CSng(PicHeight * 15 / 10)
-                Dim rectHeight As Single = CSng(PicHeight / 2)
+                Dim rectSize As Single = PicHeight * 15 / 10
+                Dim rectHeight As Single = PicHeight / 2
 
                 g.DrawRectangle(pathPen, 0, 0, rectSize * zoomValue, rectHeight * zoomValue)
             End If

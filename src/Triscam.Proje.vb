@@ -349,9 +349,7 @@ Partial Public Class Triscam
         If chcboxDatayiKaydet.Checked Then
             Dim yazici As System.IO.StreamWriter
             yazici = My.Computer.FileSystem.OpenTextFileWriter("\PROJELER\Database.txt", True)
-            Dim dateValue As Date
-            dateValue = Today
-            yazici.WriteLine(numara & "  " & dateValue)
+            yazici.WriteLine(numara & "  " & Today)
             yazici.Close()
         End If
     End Function
@@ -375,9 +373,7 @@ Partial Public Class Triscam
             Next
             Dim yazici As System.IO.StreamWriter
             yazici = My.Computer.FileSystem.OpenTextFileWriter("\PROJELER\Database.txt", True)
-            Dim dateValue As Date
-            dateValue = Today
-            yazici.WriteLine(numara & "  " & dateValue)
+            yazici.WriteLine(numara & "  " & Today)
             yazici.Close()
             Return 0
         End If
@@ -616,16 +612,14 @@ Partial Public Class Triscam
         Dim sayi As Byte = 1
         Dim oku As System.IO.StreamReader
         Dim json As String
-        Dim dosya_ismi As String
-        dosya_ismi = dosyaadi
         ' An empty name leaves an empty project.
-        If dosya_ismi Is "" Then
+        If dosyaadi Is "" Then
             textlist.Clear()
             lboxText.Items.Clear()
         Else
             Dim nesne As toplu_veriler = Nothing
             Try
-                oku = New System.IO.StreamReader(dosya_ismi)
+                oku = New System.IO.StreamReader(dosyaadi)
                 json = oku.ReadToEnd
                 oku.Close()
                 Console.WriteLine(json)
@@ -705,7 +699,6 @@ Partial Public Class Triscam
         ' up are not included.
         Dim json As String = Newtonsoft.Json.JsonConvert.SerializeObject(nesne)
         Console.WriteLine(json)
-        Dim formatliJson As String = Newtonsoft.Json.JsonConvert.SerializeObject(textlist)
         Dim opnDosya As New SaveFileDialog
         opnDosya.InitialDirectory = "C:\PROJELER"
         opnDosya.Filter = "textdosyalari|*.txt"
