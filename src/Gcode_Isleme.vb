@@ -168,7 +168,7 @@ Module Gcode_Isleme
     End Function
 
     ''' <summary>
-    ''' Gcoddeisle measures each move's direction and distance from these values and keeps them
+    ''' Gcodeisle measures each move's direction and distance from these values and keeps them
     ''' between calls.
     ''' </summary>
     Public Function koordinatgonder(ByVal lblx As String, ByVal lbly As String, ByVal lbla As String)
@@ -177,7 +177,7 @@ Module Gcode_Isleme
         lbla1 = lbla
     End Function
 
-    Public Function Gcoddeisle(ByVal okunansatir As String, ByVal SerialPort1 As System.IO.Ports.SerialPort, ByVal lblx As String, ByVal lbly As String, ByVal lbla As String, ByVal machine() As Double, ByVal simulationonoff As Boolean, darbesiddeti As String, silindircapi As String, divizoryonu As Boolean) As String()
+    Public Function Gcodeisle(ByVal okunansatir As String, ByVal SerialPort1 As System.IO.Ports.SerialPort, ByVal lblx As String, ByVal lbly As String, ByVal lbla As String, ByVal machine() As Double, ByVal simulationonoff As Boolean, darbesiddeti As String, silindircapi As String, divizoryonu As Boolean) As String()
         Dim Dosyasatir() As String
         Try
             Dim unitfactor_xy As Double = machine(2)
@@ -370,9 +370,9 @@ Module Gcode_Isleme
         Dim bit7 As Long = BinToDec(Val(Mid(ZPulse, 1, 8)))
         Dim bit8 As Long = BinToDec(Val(Mid(ZPulse, 9, 8)))
 
-        Dim FQuency As String = (DecToBin(Val(pw))).ToString.PadLeft(16, "0")
-        Dim bit9 As Long = BinToDec(Val(Mid(FQuency, 1, 8)))
-        Dim bit10 As Long = BinToDec(Val(Mid(FQuency, 9, 8)))
+        Dim Frequency As String = (DecToBin(Val(pw))).ToString.PadLeft(16, "0")
+        Dim bit9 As Long = BinToDec(Val(Mid(Frequency, 1, 8)))
+        Dim bit10 As Long = BinToDec(Val(Mid(Frequency, 9, 8)))
 
         ' Only the low byte is sent, so 300 goes out as 44.
         Dim ddt As Byte = BitConverter.GetBytes(CInt(darbesiddeti))(0)

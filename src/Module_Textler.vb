@@ -187,12 +187,12 @@ Module Module_Textler
     Public Function DUZ_YAZI(ByVal newtext As cText, ByVal ytext As String) As String
         Dim mektup1 As String()
         Dim mektuplar As String()
-        Dim mektup_ucfl As String
+        Dim mektup_asc As String
         Dim mektup_str As String
         Dim mektup_kaliplari As String
 
         Dim i, j, k As Integer
-        Dim pathofsin As Double = 0.0
+        Dim mektup_genisligi As Double = 0.0
         ' 2 at the start, 1 after a stroke ends, 0 while drawing. While nonzero, the next point
         ' gets "G01 M3" after it, so the move to a stroke's first point is made with the marker
         ' off.
@@ -214,10 +214,10 @@ Module Module_Textler
 
 
         For i = 1 To ksy
-            mektup_ucfl = Asc(Mid(ytext, i, 1))
+            mektup_asc = Asc(Mid(ytext, i, 1))
 
             ' Line feeds are skipped and do not advance the pen.
-            If mektup_ucfl = 10 Then
+            If mektup_asc = 10 Then
                 Continue For
             End If
 
@@ -229,7 +229,7 @@ Module Module_Textler
             newtext.textaralığı = Replace(newtext.textaralığı, ".", ",")
 
 
-            mektup_str = "CHR_" & mektup_ucfl
+            mektup_str = "CHR_" & mektup_asc
 
             mektup1 = mektup_kaliplari.Split(ControlChars.Lf)
 
@@ -242,7 +242,7 @@ Module Module_Textler
                         Dim arc() As String = Split(mektuplar(k), ",")
                         ' The advance width of this glyph in font units, used after the glyph to
                         ' move the pen.
-                        pathofsin = Split(mektuplar(1), ";")(0)
+                        mektup_genisligi = Split(mektuplar(1), ";")(0)
                         Dim x_1 As String = arc(0)
                         Dim y_1 As String = arc(1)
 
@@ -330,8 +330,8 @@ Module Module_Textler
 
             ' Moves the letter origin along the text direction. With advance 21, textboyu 5,
             ' textaralığı 1.2 and angle 0, son_x grows by 6.
-            son_x += Math.Round(pathofsin * newtext.textboyu * newtext.textaralığı * cospsioX / 21, 3)
-            son_y += Math.Round(pathofsin * newtext.textboyu * newtext.textaralığı * sinpsioX / 21, 3)
+            son_x += Math.Round(mektup_genisligi * newtext.textboyu * newtext.textaralığı * cospsioX / 21, 3)
+            son_y += Math.Round(mektup_genisligi * newtext.textboyu * newtext.textaralığı * sinpsioX / 21, 3)
         Next
         gcData = line2
         ' The leading rapid with the marker off makes the travel to the first point a non-cutting
@@ -351,12 +351,12 @@ Module Module_Textler
     Public Function YAY_DISINA_YAZI(ByVal newtext As cText, ByVal ytext As String) As String
         Dim mektup1 As String()
         Dim mektuplar As String()
-        Dim mektup_ucfl As String
+        Dim mektup_asc As String
         Dim mektup_str As String
         Dim mektup_kaliplari As String
 
         Dim i, j, k As Integer
-        Dim pathofsin As Double = 0.0
+        Dim mektup_genisligi As Double = 0.0
         Dim gcode_genel As String = ""
         Dim gcData As String = ""
         Dim basharfdurumu As Integer = 2
@@ -375,10 +375,10 @@ Module Module_Textler
 
 
         For i = 1 To ytext.Length
-            mektup_ucfl = Asc(Mid(ytext, i, 1))
+            mektup_asc = Asc(Mid(ytext, i, 1))
 
             ' Line feeds are skipped and do not advance the pen.
-            If mektup_ucfl = 10 Then
+            If mektup_asc = 10 Then
                 Continue For
             End If
 
@@ -387,7 +387,7 @@ Module Module_Textler
             newtext.textboyu = Replace(newtext.textboyu, ".", ",")
             newtext.textaralığı = Replace(newtext.textaralığı, ".", ",")
 
-            mektup_str = "CHR_" & mektup_ucfl
+            mektup_str = "CHR_" & mektup_asc
             mektuplar = mektup_kaliplari.Split(ControlChars.Lf)
 
             For j = 0 To UBound(mektuplar)
@@ -397,7 +397,7 @@ Module Module_Textler
 
                     For k = 2 To UBound(mektup1)
                         Dim arc() As String = Split(mektup1(k), ",")
-                        pathofsin = Split(mektup1(1), ";")(0)
+                        mektup_genisligi = Split(mektup1(1), ";")(0)
                         a = arc(0)
                         b = arc(1)
 
@@ -421,7 +421,7 @@ Module Module_Textler
                             ' Half the angle the letter's scaled advance spans as a chord. The
                             ' scaled advance must not exceed the diameter, or Math.Asin returns
                             ' NaN and the coordinates become NaN.
-                            basinpsioZ = Math.Asin(pathofsin * newtext.textboyu * newtext.textgenişliği / 21.0 / (2 * newtext.yaricap))
+                            basinpsioZ = Math.Asin(mektup_genisligi * newtext.textboyu * newtext.textgenişliği / 21.0 / (2 * newtext.yaricap))
 
                             sinpsi = sinpsi + sinpsioZ - basinpsioZ
 
@@ -451,7 +451,7 @@ Module Module_Textler
                                 sinpsi = Math.Atan(b / a)
                             End If
 
-                            basinpsioZ = Math.Asin(pathofsin * newtext.textboyu * newtext.textgenişliği / 21.0 / (2 * newtext.yaricap))
+                            basinpsioZ = Math.Asin(mektup_genisligi * newtext.textboyu * newtext.textgenişliği / 21.0 / (2 * newtext.yaricap))
 
                             sinpsi = sinpsi + sinpsioZ - basinpsioZ
 
@@ -481,7 +481,7 @@ Module Module_Textler
             Next
             ' Steps the angle by arc length over radius. Advance 21, textboyu 5, textaralığı 1 and
             ' radius 50 give 0.1 rad per letter. The value is rounded to 3 decimals.
-            basyonu -= Math.Round(pathofsin * newtext.textboyu * newtext.textaralığı / newtext.yaricap / 21.0, 3)
+            basyonu -= Math.Round(mektup_genisligi * newtext.textboyu * newtext.textaralığı / newtext.yaricap / 21.0, 3)
             sinpsioZ = basyonu - 1.5707
 
         Next
@@ -501,12 +501,12 @@ Module Module_Textler
     Public Function YAY_ICINE_YAZI(ByVal newtext As cText, ByVal ytext As String) As String
         Dim mektup1 As String()
         Dim mektuplar As String()
-        Dim mektup_ucfl As String
+        Dim mektup_asc As String
         Dim mektup_str As String
         Dim mektup_kaliplari As String
 
         Dim i, j, k As Integer
-        Dim pathofsin As Double = 0.0
+        Dim mektup_genisligi As Double = 0.0
         Dim gcode_genel As String = ""
         Dim gcData As String = ""
         Dim basharfdurumu As Integer = 2
@@ -521,10 +521,10 @@ Module Module_Textler
 
 
         For i = 1 To ytext.Length
-            mektup_ucfl = Asc(Mid(ytext, i, 1))
+            mektup_asc = Asc(Mid(ytext, i, 1))
 
             ' Line feeds are skipped and do not advance the pen.
-            If mektup_ucfl = 10 Then
+            If mektup_asc = 10 Then
                 Continue For
             End If
 
@@ -533,7 +533,7 @@ Module Module_Textler
             newtext.textboyu = Replace(newtext.textboyu, ".", ",")
             newtext.textaralığı = Replace(newtext.textaralığı, ".", ",")
 
-            mektup_str = "CHR_" & mektup_ucfl
+            mektup_str = "CHR_" & mektup_asc
 
             mektuplar = mektup_kaliplari.Split(ControlChars.Lf)
 
@@ -544,7 +544,7 @@ Module Module_Textler
 
                     For k = 2 To UBound(mektup1)
                         Dim arc() As String = Split(mektup1(k), ",")
-                        pathofsin = Split(mektup1(1), ";")(0)
+                        mektup_genisligi = Split(mektup1(1), ";")(0)
                         a = arc(0)
                         b = arc(1)
 
@@ -563,7 +563,7 @@ Module Module_Textler
                             Else
                                 sinpsi = Math.Atan(b / a)
                             End If
-                            basinpsioZ = Math.Asin(pathofsin * newtext.textboyu * newtext.textgenişliği / 21.0 / (2 * newtext.yaricap))
+                            basinpsioZ = Math.Asin(mektup_genisligi * newtext.textboyu * newtext.textgenişliği / 21.0 / (2 * newtext.yaricap))
                             sinpsi = sinpsi + sinpsioZ + basinpsioZ
                             a = r_h * Math.Cos(sinpsi) + newtext.yaricap * Math.Cos(basyonu) + son_x
                             b = r_h * Math.Sin(sinpsi) + newtext.yaricap * Math.Sin(basyonu) + son_y
@@ -587,7 +587,7 @@ Module Module_Textler
                             Else
                                 sinpsi = Math.Atan(b / a)
                             End If
-                            basinpsioZ = Math.Asin(pathofsin * newtext.textboyu * newtext.textgenişliği / 21.0 / (2 * newtext.yaricap))
+                            basinpsioZ = Math.Asin(mektup_genisligi * newtext.textboyu * newtext.textgenişliği / 21.0 / (2 * newtext.yaricap))
                             sinpsi = sinpsi + sinpsioZ + basinpsioZ
                             a = r_h * Math.Cos(sinpsi) + newtext.yaricap * Math.Cos(basyonu) + son_x
                             b = r_h * Math.Sin(sinpsi) + newtext.yaricap * Math.Sin(basyonu) + son_y
@@ -613,7 +613,7 @@ Module Module_Textler
                 End If
 
             Next
-            basyonu += Math.Round(pathofsin * newtext.textboyu * newtext.textaralığı / newtext.yaricap / 21.0, 3)
+            basyonu += Math.Round(mektup_genisligi * newtext.textboyu * newtext.textaralığı / newtext.yaricap / 21.0, 3)
             sinpsioZ = basyonu + 1.5707
         Next
         gcData = gcode_genel
@@ -655,14 +655,14 @@ Module Module_Textler
 
 
         For i = 0 To lines.Length - 2
-            Dim bites As Char() = lines(i).ToCharArray()
+            Dim bitler As Char() = lines(i).ToCharArray()
             ' Even rows are run left to right and odd rows right to left, so travel between rows
             ' stays short.
             If i Mod 2 = 0 Then
 
-                For j = 0 To bites.Length - 1
+                For j = 0 To bitler.Length - 1
 
-                    If bites(j) = "1" Then
+                    If bitler(j) = "1" Then
 
                         x1 = Val(newtext.X0) + newtext.textgenişliği * j
                         ' Y falls by one module per row, so the first row of the symbol sits at
@@ -681,9 +681,9 @@ Module Module_Textler
 
             Else
 
-                For k As Integer = bites.Length - 1 To CInt(j = 0) Step -1
+                For k As Integer = bitler.Length - 1 To CInt(j = 0) Step -1
 
-                    If bites(k) = "1" Then
+                    If bitler(k) = "1" Then
                         x1 = Val(newtext.X0) + newtext.textgenişliği * k
                         y1 = Val(newtext.Y0) - newtext.textgenişliği * i
 
@@ -902,12 +902,12 @@ Module Module_Textler
     Public Function DUZ_YAZI_DIVIZOR(ByVal newtext As cText, ByVal ytext As String, divizorhizi As String) As String
         Dim mektup1 As String()
         Dim mektuplar As String()
-        Dim mektup_ucfl As String
+        Dim mektup_asc As String
         Dim mektup_str As String
         Dim mektup_kaliplari As String
 
         Dim i, j, k As Integer
-        Dim pathofsin As Double = 0.0
+        Dim mektup_genisligi As Double = 0.0
         Dim basharfdurumu As Integer = 2
         Dim line2 As String = ""
         Dim gcData As String
@@ -925,9 +925,9 @@ Module Module_Textler
 
 
         For i = 1 To ksy
-            mektup_ucfl = Asc(Mid(ytext, i, 1))
+            mektup_asc = Asc(Mid(ytext, i, 1))
 
-            If mektup_ucfl = 10 Then
+            If mektup_asc = 10 Then
                 Continue For
             End If
 
@@ -937,7 +937,7 @@ Module Module_Textler
             newtext.textaralığı = Replace(newtext.textaralığı, ".", ",")
 
 
-            mektup_str = "CHR_" & mektup_ucfl
+            mektup_str = "CHR_" & mektup_asc
 
             mektup1 = mektup_kaliplari.Split(ControlChars.Lf)
 
@@ -948,7 +948,7 @@ Module Module_Textler
 
                     For k = 2 To UBound(mektuplar)
                         Dim arc() As String = Split(mektuplar(k), ",")
-                        pathofsin = Split(mektuplar(1), ";")(0)
+                        mektup_genisligi = Split(mektuplar(1), ";")(0)
                         Dim x_1 As String = arc(0)
                         Dim y_1 As String = arc(1)
 
@@ -1030,7 +1030,7 @@ Module Module_Textler
                 Continue For
             End If
             ' Advance 21, textboyu 5 and textaralığı 1 add 5 to the A value.
-            son_angle += Math.Round(pathofsin * newtext.textboyu * newtext.textaralığı / 21, 3)
+            son_angle += Math.Round(mektup_genisligi * newtext.textboyu * newtext.textaralığı / 21, 3)
 
             ' Turns the A axis at divizorhizi with the marker off, then sets the writing feed,
             ' still with M5, for the next letter.

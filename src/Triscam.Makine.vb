@@ -17,7 +17,7 @@ Partial Public Class Triscam
     Dim calisiyor As Boolean
 
     ''' <summary>
-    ''' Sends gcode to the machine one line a frame through Gcoddeisle and shows the head
+    ''' Sends gcode to the machine one line a frame through Gcodeisle and shows the head
     ''' position. After each piece the counter steps and the code is rebuilt for the next serial;
     ''' with Auto checked it marks again after txtSure ms until txtHedef is reached.
     ''' </summary>
@@ -59,11 +59,11 @@ Partial Public Class Triscam
     End Sub
 
     ''' <summary>
-    ''' Sends one G-code line and shows where the head went. False when Gcoddeisle failed (it has
+    ''' Sends one G-code line and shows where the head went. False when Gcodeisle failed (it has
     ''' shown "İşleme hatası").
     ''' </summary>
     Private Function MakineyeGonder(satir As String) As Boolean
-        Dim konum As String() = Gcoddeisle(satir, SerialPort1, lblX.Text, lblY.Text, lblA.Text, machine, simulationonoff, txtDarbeSiddeti.Text, txtSilindirCapi.Text, chcboxDivizorYonu.Checked)
+        Dim konum As String() = Gcodeisle(satir, SerialPort1, lblX.Text, lblY.Text, lblA.Text, machine, simulationonoff, txtDarbeSiddeti.Text, txtSilindirCapi.Text, chcboxDivizorYonu.Checked)
         If konum Is Nothing Then Return False
         lblX.Text = konum(0)
         lblY.Text = konum(1)

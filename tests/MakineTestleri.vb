@@ -156,7 +156,7 @@ Public Class MakineTestleri
     Sub Cercevede_yon_bitleri_darbeler_hiz_ve_darbe_siddeti_yerinde()
         Baglan(f)
         koordinatgonder("0", "0", "0")
-        Dim giden = Gonderilen(Sub() Gcoddeisle("G01 M3 F1000 X10 Y-5", f.SerialPort1, "0", "0", "0", f.machine, False, "300", "200", False)).Single()
+        Dim giden = Gonderilen(Sub() Gcodeisle("G01 M3 F1000 X10 Y-5", f.SerialPort1, "0", "0", "0", f.machine, False, "300", "200", False)).Single()
         Dim x As Integer = CInt(Math.Round(10 * f.machine(2)))
         Dim y As Integer = CInt(Math.Round(5 * f.machine(2)))
         ' Bit 0: X forward, bit 1: Y toward smaller values, bit 5: marking on. pw 800000 / 1000,
